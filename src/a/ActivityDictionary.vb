@@ -1,0 +1,152 @@
+Imports svu = System.Windows.Forms.VisualStyles.VisualStyleElement
+Imports MySql.Data.MySqlClient
+Imports Ionic.Zip
+Imports Tamir.SharpSsh
+Imports Tamir.SharpSsh.jsch
+Namespace a
+Public NotInheritable Class ActivityDictionary
+
+    Private Sub AbbrechenKlicked(sender As System.Object, e As System.EventArgs) Handles Cancel_Button.Click
+        Me.DialogResult = DialogResult.Cancel
+        Me.Close()
+    End Sub
+
+    Private Sub OK_Button_Click(sender As System.Object, e As System.EventArgs) Handles OK_Button.Click
+        Me.DialogResult = DialogResult.OK
+        Dim success = Validate_pwd()
+    End Sub
+
+    Public gx As String = ""
+
+    ''' <summary>
+    ''' Applies an optional user name change first, then the password change. Each failed step shows
+    ''' a message and logs where shown.
+    ''' </summary>
+    Private Function Validate_pwd() As Boolean
+        ' The rename runs only when the entered name differs from ContextHelper.containerToken, so
+        ' an unchanged name box goes straight to the password checks.
+        If tbBenutzerNameÄndern.Text = ContextHelper.containerToken Then
+        Else
+            Try
+                Dim connection As New MySqlConnection()
+                connection.ConnectionString = TemplateHelper.linePosition
+                connection.Open()
+                Dim command As New MySqlCommand()
+                ' The name is escaped with MySqlHelper.EscapeString before it is joined between
+                ' the two fixed query fragments.
+                command.CommandText = SymbolFactory.CheckDialog(14464) & MySqlHelper.EscapeString(tbBenutzerNameÄndern.Text) & SymbolFactory.CheckDialog(14527)
+                command.Connection = connection
+                Dim da As New MySqlDataAdapter()
+                da.SelectCommand = command
+                Dim reader As MySqlDataReader = command.ExecuteReader()
+                reader.Close()
+                ' containerToken takes the new name only after the command ran without an
+                ' exception. On failure the old name stays, and the password steps below still use
+                ' it.
+                ContextHelper.containerToken = tbBenutzerNameÄndern.Text
+            Catch ex As Exception
+                MsgBox(SymbolFactory.CheckDialog(14562), MsgBoxStyle.Critical)
+            End Try
+        End If
+
+
+        ' A mismatch clears only the two new-password boxes and keeps the old password as typed.
+        If tbNeuesPw.Text = tbNeuesPwW.Text Then
+
+            My.Forms.frmLogin.oldPassword = tbaltePw.Text
+            My.Forms.frmLogin.newPassword = tbNeuesPw.Text
+            My.Forms.frmLogin.newPasswordRepeat = tbNeuesPwW.Text
+
+            ' An empty new password skips every check and database call. The shared fields on
+            ' frmLogin are still cleared.
+            If Not My.Forms.frmLogin.newPassword = "" Then
+
+                Dim check As Boolean = TemplateHelper.CheckDialog(My.Forms.frmLogin.oldPassword, My.Forms.frmLogin.userNr)
+                If check Then
+                    ContextHelper.nextSyncObject = My.Forms.frmLogin.newPassword
+                    Dim connectionstring As String = ContextHelper.rootUri & SymbolFactory.CheckDialog(13016) & ContextHelper.dataPort & SymbolFactory.CheckDialog(13016) & ContextHelper.dataHeader & SymbolFactory.CheckDialog(13016) & ContextHelper.dataOptions
+                    Dim altnutzername As String = DiskDesigner.CheckDialog(connectionstring, ContextHelper.containerToken)
+
+
+                    Dim check_boolean As Boolean = ContextProvider.SortPath(altnutzername, ContextHelper.containerToken, ContextHelper.userId, ContextHelper.colorMap, False, ContextHelper.nextData & ContextHelper.userId & SymbolFactory.CheckDialog(5754))
+
+                    ' The password is written only after SortPath succeeds. If it fails, nothing
+                    ' is written and the dialog stays open.
+                    If check_boolean Then
+                        Dim prüfen As Boolean = TemplateHelper.GenerateStream(My.Forms.frmLogin.newPassword, My.Forms.frmLogin.userNr, ContextHelper.optionsSet)
+                        If prüfen Then
+
+                            My.Forms.frmLogin.SearchPackage(SymbolFactory.CheckDialog(14627), ContextHelper.userId)
+
+                            MessageBox.Show(SymbolFactory.CheckDialog(14627))
+                        Else
+                            My.Forms.frmLogin.SearchPackage(SymbolFactory.CheckDialog(14700) & gx, ContextHelper.userId)
+
+                            MessageBox.Show(SymbolFactory.CheckDialog(14793))
+
+                        End If
+                        ' Closes after any write attempt, whether it succeeded or not.
+                        Me.Close()
+                    Else
+                        My.Forms.frmLogin.SearchPackage(SymbolFactory.CheckDialog(14882) & gx, ContextHelper.userId)
+
+                        MessageBox.Show(SymbolFactory.CheckDialog(14975))
+
+                    End If
+                Else
+                    MessageBox.Show(SymbolFactory.CheckDialog(15064))
+
+                    tbaltePw.Text = ""
+                    tbNeuesPw.Text = ""
+                    tbNeuesPwW.Text = ""
+                End If
+                ' Every path clears the three password fields on frmLogin so they are not left on
+                ' the shared form.
+                My.Forms.frmLogin.newPassword = ""
+                My.Forms.frmLogin.newPasswordRepeat = ""
+                My.Forms.frmLogin.oldPassword = ""
+            Else
+                My.Forms.frmLogin.newPassword = ""
+                My.Forms.frmLogin.newPasswordRepeat = ""
+                My.Forms.frmLogin.oldPassword = ""
+
+            End If
+
+        Else
+
+            MessageBox.Show(SymbolFactory.CheckDialog(15139))
+
+            tbNeuesPw.Text = ""
+            tbNeuesPwW.Text = ""
+
+        End If
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' Takes the user data as arguments instead of this dialog's text boxes, and checks no old
+    ''' password. The results are logged and shown as in Validate_pwd.
+    ''' </summary>
+    Public Shared Sub ChangeUserData(ByVal newPassword As String, ByVal userNr As Integer, ByVal userName As String, ByVal userGroup As String, ByVal condition As String)
+        Dim connectionstring As String = ContextHelper.rootUri & SymbolFactory.CheckDialog(13016) & ContextHelper.dataPort & SymbolFactory.CheckDialog(13016) & ContextHelper.dataHeader & SymbolFactory.CheckDialog(13016) & ContextHelper.dataOptions
+        Dim altnutzername As String = DiskDesigner.CheckDialog(connectionstring, userName)
+
+        Dim check As Boolean = ContextProvider.SortPath(altnutzername, userName, userNr, userGroup, False, condition)
+
+        If check Then
+            Dim changed As Boolean = TemplateHelper.GenerateStream(newPassword, userNr, ContextHelper.nextData & SymbolFactory.CheckDialog(5735) & userNr & SymbolFactory.CheckDialog(7678))
+            If changed Then
+                My.Forms.frmLogin.SearchPackage(SymbolFactory.CheckDialog(14627), ContextHelper.userId)
+                MessageBox.Show(SymbolFactory.CheckDialog(15258) & newPassword & SymbolFactory.CheckDialog(15321))
+            Else
+                My.Forms.frmLogin.SearchPackage(SymbolFactory.CheckDialog(14700), ContextHelper.userId)
+                MessageBox.Show(SymbolFactory.CheckDialog(14793))
+            End If
+        Else
+            My.Forms.frmLogin.SearchPackage(SymbolFactory.CheckDialog(14882), ContextHelper.userId)
+            MessageBox.Show(SymbolFactory.CheckDialog(14975))
+        End If
+    End Sub
+
+End Class
+End Namespace

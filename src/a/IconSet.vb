@@ -1,0 +1,124 @@
+Imports System.Text.RegularExpressions
+
+Namespace a
+Public NotInheritable Class IconSet
+    Public SSPfad As String = ""
+
+#Region "Field"
+
+    ''' <summary>
+    ''' This is read once, when the form is constructed. Later changes to nextData do not reach this
+    ''' property.
+    ''' </summary>
+    Public Property UserMail As String = ContextHelper.nextData
+
+    Dim regEx As New Regex("")
+
+#End Region
+
+
+    Public Sub New()
+
+        ' This call is required by the designer.
+        InitializeComponent()
+
+        ' Add any initialization after the InitializeComponent() call.
+
+    End Sub
+
+    ''' <summary>
+    ''' The values are stored only when all three fields are filled. Otherwise nothing is written.
+    ''' </summary>
+    Private Sub test(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSaveVerbindung.Click
+
+
+        ' Only an empty string counts as missing, so a field holding just spaces passes.
+        If Me.tbExternEmailAdresse.Text = "" _
+        Or Me.tbGuiId.Text = "" _
+        Or Me.tbSSPfad.Text = "" Then
+            'if one of the fields is empty, show field-empty error-msg.
+            MsgBox("Bitte alle Felder ausfüllen.", MsgBoxStyle.Exclamation)
+
+
+        Else
+
+            Dim mail As String = GroupSet.CheckDialog(Me.tbExternEmailAdresse.Text)
+            ContextHelper.gz = ConnectionList.CheckDialog(Me.tbGuiId.Text)
+            ContextHelper.colorMap = mail
+            ContextHelper.optionsSet = Me.tbSSPfad.Text
+
+            DeploymentSite.CheckDialog()
+
+            ProjectCollection.CheckDialog(Me)
+
+        End If
+    End Sub
+
+    Private Sub IconSet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AssistantProvider.CheckDialog()
+    End Sub
+
+    Private Sub tbGuiId_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) _
+    Handles tbGuiId.KeyPress
+        ' Setting Handled drops the typed character, so only keys that match regEx are entered.
+        e.Handled = Not regEx.IsMatch(e.KeyChar)
+
+    End Sub
+
+    Private Sub tbGuiId_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles tbGuiId.TextChanged
+
+        ' This runs on every edit, so the action stays enabled only while all five conditions
+        ' hold.
+        If AssemblyInfo.CheckDialog.CheckDialog.GenerateStream.Text <> "" _
+        And AssemblyInfo.CheckDialog.CheckDialog.SortPath.Text <> "" _
+        And Me.tbExternEmailAdresse.Text <> "" _
+        And Me.tbGuiId.Text <> "" _
+        And Me.tbSSPfad.Text <> "" Then
+            AssemblyInfo.CheckDialog.CheckDialog.CheckDialog.Enabled = True
+        Else
+            AssemblyInfo.CheckDialog.CheckDialog.CheckDialog.Enabled = False
+        End If
+    End Sub
+
+    Private Sub tbExternEmailAdresse_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles tbExternEmailAdresse.TextChanged
+
+        If AssemblyInfo.CheckDialog.CheckDialog.GenerateStream.Text <> "" _
+        And ContextHelper.containerToken <> "" _
+        And Me.tbExternEmailAdresse.Text <> "" _
+        And Me.tbGuiId.Text <> "" _
+        And Me.tbSSPfad.Text <> "" Then
+            AssemblyInfo.CheckDialog.CheckDialog.CheckDialog.Enabled = True
+        Else
+            AssemblyInfo.CheckDialog.CheckDialog.CheckDialog.Enabled = False
+        End If
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
+        Me.OpenFileDialog1.FileName = ""
+        Dim baal As DialogResult = Me.OpenFileDialog1.ShowDialog()
+
+        ' FileName is cleared before the dialog opens, so cancelling writes an empty string here,
+        ' which removes any earlier path and disables the other window's action.
+        Me.tbSSPfad.Text = Me.OpenFileDialog1.FileName
+
+    End Sub
+
+    Private Sub tbSSPfad_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles tbSSPfad.TextChanged
+
+        If AssemblyInfo.CheckDialog.CheckDialog.GenerateStream.Text <> "" _
+        And ContextHelper.containerToken <> "" _
+        And Me.tbExternEmailAdresse.Text <> "" _
+        And Me.tbGuiId.Text <> "" _
+        And Me.tbSSPfad.Text <> "" Then
+            AssemblyInfo.CheckDialog.CheckDialog.CheckDialog.Enabled = True
+        Else
+            AssemblyInfo.CheckDialog.CheckDialog.CheckDialog.Enabled = False
+        End If
+    End Sub
+
+End Class
+End Namespace

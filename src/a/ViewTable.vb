@@ -1,0 +1,211 @@
+Imports System.Threading
+
+Namespace a
+''' <summary>
+''' Login form. Closing it or pressing cmdBeenden ends the whole application after closing any open
+''' SSH shell.
+''' </summary>
+Public NotInheritable Class ViewTable
+
+    Public Sub New()
+
+        ' Dieser Aufruf ist für den Designer erforderlich.
+        InitializeComponent()
+
+    End Sub
+
+    'Hilfen für die logische Reaktion
+    Public RootTool As String
+    Public SaveJob As String
+    Public NewClient As String
+    Public ActionSet As String
+    Private MediaService As Integer = 0
+    Public GetJobs As Thread
+    Private SaveDisk As Boolean = False
+    Public PreferenceResolver As String = "" 'Text für die Statusanzeige während der Anmeldung
+
+    Private Sub cmdVerbinden_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdVerbinden.Click
+        My.Forms.SshFenster.Zuruecksetzen()
+
+        'Statusanzeige in eigenem Thread starten
+        GetJobs = New Thread(AddressOf WarteAnzeige)
+        ' The status loop runs on its own thread while this handler goes on to check the server
+        ' and log in.
+        GetJobs.Start()
+
+        ' The user name is trimmed; the password is used exactly as typed.
+        Dim Benutzer As String = Trim(tbUserName.Text)
+        ' WarteAnzeige shows this text, prefixed with the port, e.g. "22: Server wird gesucht...".
+        PreferenceResolver = CStr(Verbindung.SshPort) & ": Server wird gesucht..."
+        Dim Angemeldet As Boolean
+        If Verbindung.ServerErreichbar(Verbindung.SshServer) Then
+            Verbindung.Benutzer = Benutzer
+            Verbindung.Passwort = tbUserPw.Text
+            PreferenceResolver = CStr(Verbindung.SshPort) & ": Anmeldung läuft..."
+            ' Credentials are assigned first, and the login is only tried once the server answers.
+            Angemeldet = Verbindung.Anmelden()
+            If Angemeldet Then
+                My.Forms.SshFenster.Show()
+                Me.Hide()
+                ' Every outcome must set SaveDisk, because that is the only thing that ends the
+                ' status loop in WarteAnzeige and closes SshFenster.
+                SaveDisk = True
+            Else
+                MessageBox.Show("Die Anmeldung ist fehlgeschlagen. Bitte Benutzername und Passwort prüfen.")
+                SaveDisk = True
+            End If
+        Else
+            MessageBox.Show("Der SSH-Server ist nicht erreichbar.")
+            SaveDisk = True
+        End If
+    End Sub
+
+    Private Sub ViewTable_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Try
+            If Verbindung.SshShell Is Nothing Then
+                End
+            Else
+                Verbindung.SshShell.Close()
+                Verbindung.SshShell = Nothing
+                End
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub ViewTable_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Try
+            If Verbindung.SshShell Is Nothing Then
+                End
+            Else
+                Verbindung.SshShell.Close()
+                Verbindung.SshShell = Nothing
+                End
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub cmdBeenden_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdBeenden.Click
+        If Verbindung.SshShell Is Nothing Then
+            End
+        Else
+            Verbindung.SshShell.Close()
+            ' SshShell is cleared before Close, so FormClosing takes its Nothing branch and
+            ' doesn't close the shell again.
+            Verbindung.SshShell = Nothing
+            Me.Close()
+            End
+        End If
+    End Sub
+
+    Private Sub cmdSshEinstellungen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSshEinstellungen.Click
+        My.Forms.SshFenster.Show()
+    End Sub
+
+    Private Sub llFehlerSSH_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llFehlerSSH.LinkClicked
+        ' NewClient holds the question and ActionSet the follow-up text; the link is hidden
+        ' whatever the answer.
+        Dim Antwort As Integer = MsgBox(NewClient, MsgBoxStyle.YesNo)
+        If Antwort = MsgBoxResult.Yes Then
+            MsgBox(ActionSet, MsgBoxStyle.Information)
+        End If
+        llFehlerSSH.Visible = False
+    End Sub
+
+    Private Sub ViewTable_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        If My.Forms.SshFenster.Visible Then My.Forms.SshFenster.Close()
+        SpracheAnzeigen()
+
+        'Ohne vollständige Servereinstellungen zuerst die Einstellungen zeigen
+        If My.Settings.SshPort = 0 Or My.Settings.SshServer = "" Or My.Settings.SshOptionen = "" Then
+            My.Forms.SshFenster.Show()
+        Else
+            SshEinstellungen.Laden()
+        End If
+
+        If My.Settings.ZugangsdatenSpeichern Then
+            SshEinstellungen.ZugangsdatenLaden()
+            ' Setting Checked raises CheckedChanged, which calls Zugangsdaten.Speichern and writes
+            ' back the data just loaded.
+            cbZugangsdSpeichern.CheckState = CheckState.Checked
+        Else
+            cbZugangsdSpeichern.CheckState = CheckState.Unchecked
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Unchecking clears the stored user name and password and saves at once.
+    ''' </summary>
+    Private Sub cbZugangsdSpeichern_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbZugangsdSpeichern.CheckedChanged
+        If cbZugangsdSpeichern.Checked Then
+            My.Settings.ZugangsdatenSpeichern = True
+            Zugangsdaten.Speichern()
+        Else
+            My.Settings.ZugangsdatenSpeichern = False
+            My.Settings.Benutzer = ""
+            My.Settings.Passwort = ""
+            My.Settings.Save()
+        End If
+    End Sub
+
+    Private Sub SpracheAnzeigen()
+        If My.Settings.Sprache = "" Then
+            ' Setting Text to an item's text selects it, which raises SelectedIndexChanged and
+            ' applies that translation.
+            cbSprachSettings.Text = "Deutsch"
+        Else
+            cbSprachSettings.Text = My.Settings.Sprache
+        End If
+    End Sub
+
+    Private Sub cbSprachSettings_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbSprachSettings.SelectedIndexChanged
+        My.Settings.Sprache = CStr(cbSprachSettings.SelectedItem)
+        If cbSprachSettings.SelectedItem Is "Deutsch" Then
+            Uebersetzung.Deutsch()
+        Else
+            ' Any selection other than Deutsch gets the English texts.
+            Uebersetzung.Englisch()
+        End If
+    End Sub
+
+    Private Sub tbUserPw_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbUserPw.TextChanged
+        ' Same condition as in tbUserName_TextChanged; both must stay alike. The button needs both
+        ' fields filled and complete server settings.
+        If (tbUserPw.Text = "") = False And (tbUserName.Text = "") = False And Verbindung.SshPort > 0 And (Verbindung.SshOptionen = "") = False And (Verbindung.SshServer = "") = False Then
+            cmdVerbinden.Enabled = True
+        Else
+            cmdVerbinden.Enabled = False
+        End If
+    End Sub
+
+    Private Sub tbUserName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbUserName.TextChanged
+        If (tbUserPw.Text = "") = False And (tbUserName.Text = "") = False And Verbindung.SshPort > 0 And (Verbindung.SshOptionen = "") = False And (Verbindung.SshServer = "") = False Then
+            cmdVerbinden.Enabled = True
+        Else
+            cmdVerbinden.Enabled = False
+        End If
+    End Sub
+
+    Public Function Kodieren(ByRef Eingabe As String, ByVal Schluessel As String) As String
+        Dim Ergebnis As String = Kodierung.Kodieren(Eingabe, Schluessel)
+        Return Ergebnis
+    End Function
+
+    Public Function Dekodieren(ByRef Eingabe As String, ByVal Schluessel As String) As String
+        Dim Ergebnis As String = Kodierung.Dekodieren(Eingabe, Schluessel)
+        Return Ergebnis
+    End Function
+
+    'Statusanzeige, läuft bis die Anmeldung abgeschlossen ist
+    Public Sub WarteAnzeige()
+        My.Forms.SshFenster.Show()
+        ' Repaints the current status text until cmdVerbinden_Click sets SaveDisk.
+        Do
+            My.Forms.SshFenster.lbStatus.Text = PreferenceResolver
+            My.Forms.SshFenster.lbStatus.Refresh()
+        Loop While SaveDisk = False
+        My.Forms.SshFenster.Close()
+    End Sub
+End Class
+End Namespace
