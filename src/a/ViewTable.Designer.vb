@@ -189,9 +189,6 @@ Partial Class ViewTable
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.SystemColors.ControlLight
         Me.ClientSize = New System.Drawing.Size(557, 601)
-        Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.lbAnzeige)
-        Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.lbSprachSettings)
         Me.Controls.Add(Me.cbSprachSettings)
         Me.Controls.Add(Me.cbZugangsdSpeichern)
@@ -204,6 +201,9 @@ Partial Class ViewTable
         Me.Controls.Add(Me.tbUserPw)
         Me.Controls.Add(Me.tbUserName)
         Me.Controls.Add(Me.cmdVerbinden)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.lbAnzeige)
+        Me.Controls.Add(Me.Label1)
         Me.MaximizeBox = False
         Me.MaximumSize = New System.Drawing.Size(573, 640)
         Me.MinimizeBox = False

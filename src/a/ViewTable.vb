@@ -27,36 +27,36 @@ Public NotInheritable Class ViewTable
     Private Sub cmdVerbinden_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdVerbinden.Click
         My.Forms.SshFenster.Zuruecksetzen()
 
-        'Statusanzeige in eigenem Thread starten
-        GetJobs = New Thread(AddressOf WarteAnzeige)
-        ' The status loop runs on its own thread while this handler goes on to check the server
-        ' and log in.
-        GetJobs.Start()
+        SaveDisk = False
 
         ' The user name is trimmed; the password is used exactly as typed.
         Dim Benutzer As String = Trim(tbUserName.Text)
         ' WarteAnzeige shows this text, prefixed with the port, e.g. "22: Server wird gesucht...".
         PreferenceResolver = CStr(Verbindung.SshPort) & ": Server wird gesucht..."
+        WarteAnzeige()
         Dim Angemeldet As Boolean
         If Verbindung.ServerErreichbar(Verbindung.SshServer) Then
             Verbindung.Benutzer = Benutzer
             Verbindung.Passwort = tbUserPw.Text
             PreferenceResolver = CStr(Verbindung.SshPort) & ": Anmeldung läuft..."
+            WarteAnzeige()
             ' Credentials are assigned first, and the login is only tried once the server answers.
             Angemeldet = Verbindung.Anmelden()
             If Angemeldet Then
                 My.Forms.SshFenster.Show()
                 Me.Hide()
-                ' Every outcome must set SaveDisk, because that is the only thing that ends the
-                ' status loop in WarteAnzeige and closes SshFenster.
                 SaveDisk = True
             Else
+                llFehlerSSH.Visible = True
                 MessageBox.Show("Die Anmeldung ist fehlgeschlagen. Bitte Benutzername und Passwort prüfen.")
                 SaveDisk = True
+                WarteAnzeige()
             End If
         Else
+            llFehlerSSH.Visible = True
             MessageBox.Show("Der SSH-Server ist nicht erreichbar.")
             SaveDisk = True
+            WarteAnzeige()
         End If
     End Sub
 
@@ -197,15 +197,16 @@ Public NotInheritable Class ViewTable
         Return Ergebnis
     End Function
 
-    'Statusanzeige, läuft bis die Anmeldung abgeschlossen ist
+    'Statusanzeige im UI-Thread, bis die Anmeldung abgeschlossen ist
     Public Sub WarteAnzeige()
         My.Forms.SshFenster.Show()
-        ' Repaints the current status text until cmdVerbinden_Click sets SaveDisk.
-        Do
+        ' Paints the current status text; once cmdVerbinden_Click has set SaveDisk it closes SshFenster.
+        If SaveDisk = False Then
             My.Forms.SshFenster.lbStatus.Text = PreferenceResolver
             My.Forms.SshFenster.lbStatus.Refresh()
-        Loop While SaveDisk = False
-        My.Forms.SshFenster.Close()
+        Else
+            My.Forms.SshFenster.Close()
+        End If
     End Sub
 End Class
 End Namespace

@@ -1,0 +1,16 @@
+Namespace a
+Module SshEinstellungen
+
+    Public Sub Laden()
+        Verbindung.SshServer = My.Settings.SshServer
+        Verbindung.SshPort = My.Settings.SshPort
+        Verbindung.SshOptionen = My.Settings.SshOptionen
+    End Sub
+
+    Public Sub ZugangsdatenLaden()
+        My.Forms.ViewTable.tbUserName.Text = My.Settings.Benutzer
+        My.Forms.ViewTable.tbUserPw.Text = My.Forms.ViewTable.Dekodieren(My.Settings.Passwort, My.Settings.Benutzer)
+    End Sub
+
+End Module
+End Namespace
