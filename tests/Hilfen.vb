@@ -12,21 +12,59 @@ Module Hilfen
     Public Const TestPasswort As String = "Test-Passwort1"
 
     ''' <summary>A new login form, shown as the program shows it, with the SSH settings given.</summary>
-    Function Anmeldeformular(Optional ByVal Port As Integer = SshPort) As a.ViewTable
+    Function Anmeldeformular(Optional ByVal Port As Integer = SshPort, Optional ByVal Email As String = "garleto@example.org") As a.frmLogin
         Dim s = My.MySettings.Default
         s.SshServer = "127.0.0.1" : s.SshPort = Port : s.SshOptionen = "xterm"
         s.ZugangsdatenSpeichern = False : s.Benutzer = "" : s.Passwort = "" : s.Sprache = ""
+        s.Email = Email : s.GuiId = 10001 : s.Skriptpfad = "dienst.sh"
+        s.Save()
         a.Verbindung.SshShell = Nothing : a.Verbindung.SshServer = "" : a.Verbindung.SshPort = 0 : a.Verbindung.SshOptionen = ""
         My.MyProject.Forms.SshFenster = Nothing
-        My.MyProject.Forms.ViewTable = Nothing
-        Dim f = My.MyProject.Forms.ViewTable
+        My.MyProject.Forms.ConnectionManager = Nothing
+        My.MyProject.Forms.IconSet = Nothing
+        My.MyProject.Forms.frmLogin = Nothing
+        Dim f = My.MyProject.Forms.frmLogin
         f.Show()
         Application.DoEvents()
         Return f
     End Function
 
-    ''' <summary>Runs a step and closes each message box that it shows; gives their texts.</summary>
-    Function Meldungen(ByVal Schritt As Action) As List(Of String)
+    ''' <summary>The test rows in the customer database, and a data folder of its own.</summary>
+    Sub Testdaten()
+        Using c As New MySql.Data.MySqlClient.MySqlConnection(a.TemplateHelper.linePosition & ";AllowUserVariables=true")
+            c.Open()
+            Call New MySql.Data.MySqlClient.MySqlCommand(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "daten.sql")), c).ExecuteNonQuery()
+        End Using
+        Dim Ordner = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(Ordner)
+        Environment.CurrentDirectory = Ordner
+        a.ContextHelper.optionsSet = IO.Path.Combine(Ordner, "dienst.sh")
+        a.ContextHelper.userId = 10001
+        a.ContextHelper.colorMap = "garleto@example.org"
+    End Sub
+
+    ''' <summary>A value of the customer database.</summary>
+    Function Wert(ByVal Sql As String) As Object
+        Using c As New MySql.Data.MySqlClient.MySqlConnection(a.TemplateHelper.linePosition)
+            c.Open()
+            Return New MySql.Data.MySqlClient.MySqlCommand(Sql, c).ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Signs in with the test account, as the program does, and gives the main window.</summary>
+    Function Angemeldet() As GARLETO_Zugang.ConnectionManager
+        Dim f = Anmeldeformular()
+        f.tbUserName.Text = TestBenutzer
+        f.tbUserPw.Text = TestPasswort
+        f.cmdVerbinden.PerformClick()
+        Return My.MyProject.Forms.ConnectionManager
+    End Function
+
+    ''' <summary>
+    ''' Runs a step and closes each message box that it shows; gives their texts. An input box that
+    ''' it shows gets Antwort.
+    ''' </summary>
+    Function Meldungen(ByVal Schritt As Action, Optional ByVal Antwort As String = Nothing) As List(Of String)
         Dim Texte As New List(Of String)
         Dim Uhr As New Timer With {.Interval = 200}
         AddHandler Uhr.Tick, Sub()
@@ -35,6 +73,9 @@ Module Hilfen
                                      If Feld IsNot Nothing Then
                                          Texte.Add(CStr(Feld.GetValue(f)))
                                          f.Close()
+                                     ElseIf f.GetType() Is GetType(Form) Then
+                                         f.Controls.OfType(Of TextBox).Single().Text = Antwort
+                                         f.AcceptButton.PerformClick()
                                      End If
                                  Next
                              End Sub

@@ -22,6 +22,27 @@ Partial Public NotInheritable Class ConnectionManager
     ''' </summary>
     Private protocolLoadCount As Integer = 0
     Private knownDomains As New ListBox
+    Public ef As String = ""
+
+    Private Sub cmdCloseGARLETO_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdCloseGARLETO.Click
+        My.Forms.frmLogin.Close()
+    End Sub
+
+    Private Sub BenutzerNeuToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BenutzerNeuToolStripMenuItem.Click
+        My.Forms.DockingPaneScope.Show()
+    End Sub
+
+    ''' <summary>
+    ''' A new password for the selected customer; its key zip is written anew.
+    ''' </summary>
+    Private Sub BenutzerPasswortÄndernToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BenutzerPasswortÄndernToolStripMenuItem.Click
+        If lvKunde.SelectedItems.Count = 0 Then Return
+        Dim Kunde As ListViewItem = lvKunde.SelectedItems(0)
+        Dim Passwort As String = InputBox("Neues Passwort für " & Kunde.SubItems(1).Text & ":")
+        If Passwort = "" Then Return
+        a.ActivityDictionary.ChangeUserData(Passwort, CInt(Kunde.Text), Kunde.SubItems(1).Text, Kunde.SubItems(3).Text,
+            a.ContextHelper.nextData & "\Schluessel\" & Kunde.SubItems(1).Text & "\" & Kunde.Text & ".zip")
+    End Sub
 
     Private Sub UnusedEventHandler(ByVal sender As Object, ByVal e As EventArgs)
     End Sub

@@ -8,7 +8,7 @@ Namespace My
 
         ' Closing the login form ends the program.
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.My.Forms.ViewTable
+            Me.MainForm = Global.My.Forms.frmLogin
         End Sub
 
     End Class

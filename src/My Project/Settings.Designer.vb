@@ -81,6 +81,50 @@ Namespace My
             End Set
         End Property
 
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property Email() As String
+            Get
+                Return CType(Me("Email"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Email") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("0")> _
+        Public Property GuiId() As Integer
+            Get
+                Return CType(Me("GuiId"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("GuiId") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property Skriptpfad() As String
+            Get
+                Return CType(Me("Skriptpfad"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Skriptpfad") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("Daten")> _
+        Public ReadOnly Property Datenordner() As String
+            Get
+                Return CType(Me("Datenordner"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("Server=127.0.0.1;Port=3306;Database=verwaltung;Uid=verwaltung;Pwd=verwaltung")> _
+        Public ReadOnly Property Datenbank() As String
+            Get
+                Return CType(Me("Datenbank"), String)
+            End Get
+        End Property
+
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _

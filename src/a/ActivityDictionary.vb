@@ -65,7 +65,7 @@ Public NotInheritable Class ActivityDictionary
                 If check Then
                     ContextHelper.nextSyncObject = My.Forms.frmLogin.newPassword
                     Dim connectionstring As String = ContextHelper.rootUri & SymbolFactory.CheckDialog(13016) & ContextHelper.dataPort & SymbolFactory.CheckDialog(13016) & ContextHelper.dataHeader & SymbolFactory.CheckDialog(13016) & ContextHelper.dataOptions
-                    Dim altnutzername As String = DiskDesigner.CheckDialog(connectionstring, ContextHelper.containerToken)
+                    Dim altnutzername As String = Kodierung.Kodieren(connectionstring, ContextHelper.containerToken)
 
 
                     Dim check_boolean As Boolean = ContextProvider.SortPath(altnutzername, ContextHelper.containerToken, ContextHelper.userId, ContextHelper.colorMap, False, ContextHelper.nextData & ContextHelper.userId & SymbolFactory.CheckDialog(5754))
@@ -129,7 +129,7 @@ Public NotInheritable Class ActivityDictionary
     ''' </summary>
     Public Shared Sub ChangeUserData(ByVal newPassword As String, ByVal userNr As Integer, ByVal userName As String, ByVal userGroup As String, ByVal condition As String)
         Dim connectionstring As String = ContextHelper.rootUri & SymbolFactory.CheckDialog(13016) & ContextHelper.dataPort & SymbolFactory.CheckDialog(13016) & ContextHelper.dataHeader & SymbolFactory.CheckDialog(13016) & ContextHelper.dataOptions
-        Dim altnutzername As String = DiskDesigner.CheckDialog(connectionstring, userName)
+        Dim altnutzername As String = Kodierung.Kodieren(connectionstring, userName)
 
         Dim check As Boolean = ContextProvider.SortPath(altnutzername, userName, userNr, userGroup, False, condition)
 

@@ -41,7 +41,7 @@ Public NotInheritable Class DockingPaneScope
             bRC = neuenISPConfUserAnlegen()
 
             If bRC = True Then
-                lvItem = My.Forms.CheckDialog.UncheckOptions.Items.Add(tbNeuBenGuiId.Text)
+                lvItem = My.Forms.ConnectionManager.lvKunde.Items.Add(tbNeuBenGuiId.Text)
                 lvItem.SubItems.Add(tBenutzer)
                 lvItem.SubItems.Add(tbNeuBenName.Text)
                 lvItem.SubItems.Add(tbNeuBenExterEmail.Text)
@@ -54,9 +54,9 @@ Public NotInheritable Class DockingPaneScope
                 lvItem.SubItems.Add(CStr(cbNeuBenFtp.SelectedItem))
                 lvItem.SubItems.Add("Ja")
                 lvItem = Nothing
-                TemplateHelper.SortPath(tBenutzer & ": Anlage des neuen Benutzers ist OK.", ContextHelper.gz)
+                TemplateHelper.SortPath(tBenutzer & ": Anlage des neuen Benutzers ist OK.", ContextHelper.userId)
             Else
-                TemplateHelper.SortPath(tBenutzer & ": Anlage des neuen Benutzers ist NICHT OK.", ContextHelper.gz)
+                TemplateHelper.SortPath(tBenutzer & ": Anlage des neuen Benutzers ist NICHT OK.", ContextHelper.userId)
                 MsgBox(tBenutzer & ": Anlage des neuen Benutzers ist NICHT OK.", MsgBoxStyle.Critical)
             End If
 
@@ -193,7 +193,7 @@ Public NotInheritable Class DockingPaneScope
         ' Initialisierung der MySql-Datab
         '-----------------------------------------
         Dim connection As MySqlConnection
-        Dim tFormWert As String = My.Forms.CheckDialog.ef
+        Dim tFormWert As String = My.Forms.ConnectionManager.ef
         connection = New MySqlConnection()
         TemplateHelper.CheckDialog()
         connection.ConnectionString = TemplateHelper.linePosition
@@ -395,7 +395,7 @@ Public NotInheritable Class DockingPaneScope
         '-----------------------------------------
         Dim connection As MySqlConnection
         Dim iDns As Integer
-        Dim tFormWert As String = My.Forms.CheckDialog.ef
+        Dim tFormWert As String = My.Forms.ConnectionManager.ef
         connection = New MySqlConnection()
         TemplateHelper.CheckDialog()
         connection.ConnectionString = TemplateHelper.linePosition
@@ -571,7 +571,7 @@ Public NotInheritable Class DockingPaneScope
         Dim bRC As Boolean
         Dim tSchluessel As String
 
-        tSchluessel = DiskDesigner.CheckDialog(ContextHelper.rootUri & " " & CStr(ContextHelper.ha) & " " & ContextHelper.dataHeader & " " & CStr(ContextHelper.hb), tBenutzer)
+        tSchluessel = Kodierung.Kodieren(ContextHelper.rootUri & " " & CStr(ContextHelper.dataPort) & " " & ContextHelper.dataHeader & " " & CStr(ContextHelper.dataOptions), tBenutzer)
 
         bRC = schluesselSpeichern(tSchluessel)
 

@@ -43,7 +43,7 @@ Public NotInheritable Class IconSet
         Else
 
             Dim mail As String = GroupSet.CheckDialog(Me.tbExternEmailAdresse.Text)
-            ContextHelper.gz = ConnectionList.CheckDialog(Me.tbGuiId.Text)
+            ContextHelper.userId = ConnectionList.CheckDialog(Me.tbGuiId.Text)
             ContextHelper.colorMap = mail
             ContextHelper.optionsSet = Me.tbSSPfad.Text
 
@@ -70,28 +70,28 @@ Public NotInheritable Class IconSet
 
         ' This runs on every edit, so the action stays enabled only while all five conditions
         ' hold.
-        If AssemblyInfo.CheckDialog.CheckDialog.GenerateStream.Text <> "" _
-        And AssemblyInfo.CheckDialog.CheckDialog.SortPath.Text <> "" _
+        If My.Forms.frmLogin.tbUserPw.Text <> "" _
+        And My.Forms.frmLogin.tbUserName.Text <> "" _
         And Me.tbExternEmailAdresse.Text <> "" _
         And Me.tbGuiId.Text <> "" _
         And Me.tbSSPfad.Text <> "" Then
-            AssemblyInfo.CheckDialog.CheckDialog.CheckDialog.Enabled = True
+            My.Forms.frmLogin.cmdVerbinden.Enabled = True
         Else
-            AssemblyInfo.CheckDialog.CheckDialog.CheckDialog.Enabled = False
+            My.Forms.frmLogin.cmdVerbinden.Enabled = False
         End If
     End Sub
 
     Private Sub tbExternEmailAdresse_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles tbExternEmailAdresse.TextChanged
 
-        If AssemblyInfo.CheckDialog.CheckDialog.GenerateStream.Text <> "" _
+        If My.Forms.frmLogin.tbUserPw.Text <> "" _
         And ContextHelper.containerToken <> "" _
         And Me.tbExternEmailAdresse.Text <> "" _
         And Me.tbGuiId.Text <> "" _
         And Me.tbSSPfad.Text <> "" Then
-            AssemblyInfo.CheckDialog.CheckDialog.CheckDialog.Enabled = True
+            My.Forms.frmLogin.cmdVerbinden.Enabled = True
         Else
-            AssemblyInfo.CheckDialog.CheckDialog.CheckDialog.Enabled = False
+            My.Forms.frmLogin.cmdVerbinden.Enabled = False
         End If
     End Sub
 
@@ -109,14 +109,14 @@ Public NotInheritable Class IconSet
     Private Sub tbSSPfad_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles tbSSPfad.TextChanged
 
-        If AssemblyInfo.CheckDialog.CheckDialog.GenerateStream.Text <> "" _
+        If My.Forms.frmLogin.tbUserPw.Text <> "" _
         And ContextHelper.containerToken <> "" _
         And Me.tbExternEmailAdresse.Text <> "" _
         And Me.tbGuiId.Text <> "" _
         And Me.tbSSPfad.Text <> "" Then
-            AssemblyInfo.CheckDialog.CheckDialog.CheckDialog.Enabled = True
+            My.Forms.frmLogin.cmdVerbinden.Enabled = True
         Else
-            AssemblyInfo.CheckDialog.CheckDialog.CheckDialog.Enabled = False
+            My.Forms.frmLogin.cmdVerbinden.Enabled = False
         End If
     End Sub
 

@@ -8,8 +8,8 @@ Module SshEinstellungen
     End Sub
 
     Public Sub ZugangsdatenLaden()
-        My.Forms.ViewTable.tbUserName.Text = My.Settings.Benutzer
-        My.Forms.ViewTable.tbUserPw.Text = My.Forms.ViewTable.Dekodieren(My.Settings.Passwort, My.Settings.Benutzer)
+        My.Forms.frmLogin.tbUserName.Text = My.Settings.Benutzer
+        My.Forms.frmLogin.tbUserPw.Text = My.Forms.frmLogin.Dekodieren(My.Settings.Passwort, My.Settings.Benutzer)
     End Sub
 
 End Module

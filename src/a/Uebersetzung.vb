@@ -21,7 +21,7 @@ Module Uebersetzung
     End Sub
 
     Private Sub Setzen(ByVal ParamArray Texte() As String)
-        With My.Forms.ViewTable
+        With My.Forms.frmLogin
             .Text = Texte(0)
             .lbBenutzername.Text = Texte(1)
             .lbPasswort.Text = Texte(2)

@@ -5,7 +5,7 @@ Namespace a
 ''' Login form. Closing it or pressing cmdBeenden ends the whole application after closing any open
 ''' SSH shell.
 ''' </summary>
-Public NotInheritable Class ViewTable
+Public NotInheritable Class frmLogin
 
     Public Sub New()
 
@@ -23,6 +23,25 @@ Public NotInheritable Class ViewTable
     Public GetJobs As Thread
     Private SaveDisk As Boolean = False
     Public PreferenceResolver As String = "" 'Text für die Statusanzeige während der Anmeldung
+    Public oldPassword, newPassword, newPasswordRepeat As String
+
+    ''' <summary>
+    ''' The gui_id of the user whose name this form holds.
+    ''' </summary>
+    Public ReadOnly Property userNr As Integer
+        Get
+            Using Verbindung As New MySql.Data.MySqlClient.MySqlConnection(TemplateHelper.linePosition)
+                Verbindung.Open()
+                Dim Befehl As New MySql.Data.MySqlClient.MySqlCommand("SELECT gui_id FROM benutzer WHERE benutzer = @benutzer", Verbindung)
+                Befehl.Parameters.AddWithValue("@benutzer", Trim(tbUserName.Text))
+                Return CInt(Befehl.ExecuteScalar())
+            End Using
+        End Get
+    End Property
+
+    Public Sub SearchPackage(ByVal text As String, ByVal guiId As Integer)
+        TemplateHelper.SortPath(text, guiId)
+    End Sub
 
     Private Sub cmdVerbinden_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdVerbinden.Click
         My.Forms.SshFenster.Zuruecksetzen()
@@ -44,6 +63,7 @@ Public NotInheritable Class ViewTable
             Angemeldet = Verbindung.Anmelden()
             If Angemeldet Then
                 My.Forms.SshFenster.Show()
+                My.Forms.ConnectionManager.Show()
                 Me.Hide()
                 SaveDisk = True
             Else
@@ -99,6 +119,12 @@ Public NotInheritable Class ViewTable
         End If
     End Sub
 
+    Private Sub cmdPasswdAendern_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdPasswdAendern.Click
+        ContextHelper.containerToken = Trim(tbUserName.Text)
+        My.Forms.ActivityDictionary.tbBenutzerNameÄndern.Text = ContextHelper.containerToken
+        My.Forms.ActivityDictionary.Show()
+    End Sub
+
     Private Sub cmdSshEinstellungen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSshEinstellungen.Click
         My.Forms.SshFenster.Show()
     End Sub
@@ -122,6 +148,9 @@ Public NotInheritable Class ViewTable
             My.Forms.SshFenster.Show()
         Else
             SshEinstellungen.Laden()
+        End If
+        If My.Settings.Email = "" Or My.Settings.GuiId = 0 Or My.Settings.Skriptpfad = "" Then
+            My.Forms.IconSet.Show()
         End If
 
         If My.Settings.ZugangsdatenSpeichern Then
@@ -174,16 +203,20 @@ Public NotInheritable Class ViewTable
         ' fields filled and complete server settings.
         If (tbUserPw.Text = "") = False And (tbUserName.Text = "") = False And Verbindung.SshPort > 0 And (Verbindung.SshOptionen = "") = False And (Verbindung.SshServer = "") = False Then
             cmdVerbinden.Enabled = True
+            cmdPasswdAendern.Enabled = True
         Else
             cmdVerbinden.Enabled = False
+            cmdPasswdAendern.Enabled = False
         End If
     End Sub
 
     Private Sub tbUserName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbUserName.TextChanged
         If (tbUserPw.Text = "") = False And (tbUserName.Text = "") = False And Verbindung.SshPort > 0 And (Verbindung.SshOptionen = "") = False And (Verbindung.SshServer = "") = False Then
             cmdVerbinden.Enabled = True
+            cmdPasswdAendern.Enabled = True
         Else
             cmdVerbinden.Enabled = False
+            cmdPasswdAendern.Enabled = False
         End If
     End Sub
 

@@ -1,0 +1,47 @@
+Imports MySql.Data.MySqlClient
+
+Namespace a
+''' <summary>
+''' What the customer dialogs share: the signed-in user, the data from IconSet, the data folder and
+''' the connection data that a customer's key carries.
+''' </summary>
+Module ContextHelper
+
+    Public containerToken As String = ""
+    Public userId As Integer = My.Settings.GuiId
+    Public colorMap As String = My.Settings.Email
+    Public optionsSet As String = My.Settings.Skriptpfad
+    Public nextSyncObject As String = ""
+
+    Public ReadOnly Property nextData As String
+        Get
+            Return IO.Path.GetFullPath(My.Settings.Datenordner)
+        End Get
+    End Property
+
+    Public ReadOnly Property rootUri As String
+        Get
+            Return Verbindung.SshServer
+        End Get
+    End Property
+
+    Public ReadOnly Property dataPort As Integer
+        Get
+            Return Verbindung.SshPort
+        End Get
+    End Property
+
+    Public ReadOnly Property dataHeader As String
+        Get
+            Return CStr(New MySqlConnectionStringBuilder(TemplateHelper.linePosition).Port)
+        End Get
+    End Property
+
+    Public ReadOnly Property dataOptions As String
+        Get
+            Return Verbindung.SshOptionen
+        End Get
+    End Property
+
+End Module
+End Namespace
