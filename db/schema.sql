@@ -1,4 +1,7 @@
 -- Customer database of the administration client.
+CREATE DATABASE IF NOT EXISTS verwaltung;
+USE verwaltung;
+
 CREATE TABLE IF NOT EXISTS benutzer (
   gui_id INT NOT NULL PRIMARY KEY,
   benutzer VARCHAR(64) NOT NULL,
@@ -35,4 +38,24 @@ CREATE TABLE IF NOT EXISTS protokoll (
   wer VARCHAR(64),
   was TEXT,
   zeit DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP
+);
+
+-- Database of the website assignment window; its benutzer is not the customer database's.
+CREATE DATABASE IF NOT EXISTS webseiten;
+USE webseiten;
+
+CREATE TABLE IF NOT EXISTS benutzer (
+  GUID INT NOT NULL PRIMARY KEY,
+  UserName VARCHAR(64) NOT NULL,
+  Gruppe INT NOT NULL DEFAULT 0
+);
+
+CREATE TABLE IF NOT EXISTS webseiten (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  GUID INT NOT NULL,
+  Webseite VARCHAR(255) NOT NULL
+);
+
+CREATE TABLE IF NOT EXISTS seiten (
+  SeitenName VARCHAR(255) NOT NULL
 );

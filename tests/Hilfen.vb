@@ -31,10 +31,7 @@ Module Hilfen
 
     ''' <summary>The test rows in the customer database, and a data folder of its own.</summary>
     Sub Testdaten()
-        Using c As New MySql.Data.MySqlClient.MySqlConnection(a.TemplateHelper.linePosition & ";AllowUserVariables=true")
-            c.Open()
-            Call New MySql.Data.MySqlClient.MySqlCommand(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "daten.sql")), c).ExecuteNonQuery()
-        End Using
+        Wert(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "daten.sql")))
         Dim Ordner = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         IO.Directory.CreateDirectory(Ordner)
         Environment.CurrentDirectory = Ordner
@@ -43,9 +40,14 @@ Module Hilfen
         a.ContextHelper.colorMap = "garleto@example.org"
     End Sub
 
-    ''' <summary>A value of the customer database.</summary>
-    Function Wert(ByVal Sql As String) As Object
-        Using c As New MySql.Data.MySqlClient.MySqlConnection(a.TemplateHelper.linePosition)
+    ''' <summary>The test rows in the website database, with Zusatz run after them.</summary>
+    Sub Webseitendaten(Optional ByVal Zusatz As String = "")
+        Wert(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "webseiten.sql")) & Zusatz, My.MySettings.Default.WebseitenDatenbank)
+    End Sub
+
+    ''' <summary>A value of the customer database, or of the one given.</summary>
+    Function Wert(ByVal Sql As String, Optional ByVal Datenbank As String = Nothing) As Object
+        Using c As New MySql.Data.MySqlClient.MySqlConnection(If(Datenbank, a.TemplateHelper.linePosition))
             c.Open()
             Return New MySql.Data.MySqlClient.MySqlCommand(Sql, c).ExecuteScalar()
         End Using

@@ -41,7 +41,7 @@ Public NotInheritable Class PcitureTable
 
     Private Sub LoadUserNames()
 
-        Dim sErrorText As String = My.Forms.frmMain.sProgramName
+        Dim sErrorText As String = My.Forms.ConnectionManager.sProgramName
         Dim sqlCon As New MySqlConnection
         mG.ReadConnectionSettings()
         sqlCon.ConnectionString = mG.sConnectionString
@@ -113,7 +113,7 @@ Public NotInheritable Class PcitureTable
 
     Private Function GetGuid(ByVal sUserName As String) As String
 
-        Dim sErrorText As String = My.Forms.frmMain.sProgramName
+        Dim sErrorText As String = My.Forms.ConnectionManager.sProgramName
         Dim sqlCon As New MySqlConnection
         mG.ReadConnectionSettings()
         sqlCon.ConnectionString = mG.sConnectionString
@@ -155,7 +155,7 @@ Public NotInheritable Class PcitureTable
 
     Private Sub LoadWebsiteNames()
 
-        Dim sErrorText As String = My.Forms.frmMain.sProgramName
+        Dim sErrorText As String = My.Forms.ConnectionManager.sProgramName
         Dim sqlCon As New MySqlConnection
         mG.ReadConnectionSettings()
         sqlCon.ConnectionString = mG.sConnectionString
@@ -214,7 +214,7 @@ Public NotInheritable Class PcitureTable
 
     Private Function CheckWebsite(ByVal sWebseite As String) As Boolean
 
-        Dim sErrorText As String = My.Forms.frmMain.sProgramName
+        Dim sErrorText As String = My.Forms.ConnectionManager.sProgramName
         Dim sqlCon As New MySqlConnection
         mG.ReadConnectionSettings()
         sqlCon.ConnectionString = mG.sConnectionString

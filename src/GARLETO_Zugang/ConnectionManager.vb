@@ -23,6 +23,11 @@ Partial Public NotInheritable Class ConnectionManager
     Private protocolLoadCount As Integer = 0
     Private knownDomains As New ListBox
     Public ef As String = ""
+    Public sProgramName As String = "Control-Panel"
+
+    Private Sub cmsWebseiteNeu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmsWebseiteNeu.Click
+        My.Forms.PcitureTable.Show()
+    End Sub
 
     Private Sub cmdCloseGARLETO_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdCloseGARLETO.Click
         My.Forms.frmLogin.Close()

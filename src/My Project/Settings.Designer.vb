@@ -125,6 +125,13 @@ Namespace My
             End Get
         End Property
 
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("Server=127.0.0.1;Port=3306;Database=webseiten;Uid=verwaltung;Pwd=verwaltung")> _
+        Public ReadOnly Property WebseitenDatenbank() As String
+            Get
+                Return CType(Me("WebseitenDatenbank"), String)
+            End Get
+        End Property
+
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _

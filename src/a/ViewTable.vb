@@ -63,6 +63,7 @@ Public NotInheritable Class frmLogin
             Angemeldet = Verbindung.Anmelden()
             If Angemeldet Then
                 My.Forms.SshFenster.Show()
+                GARLETO.mG.Anmelden(Benutzer)
                 My.Forms.ConnectionManager.Show()
                 Me.Hide()
                 SaveDisk = True
