@@ -7,11 +7,20 @@ Namespace a
 ''' </summary>
 Module ContextHelper
 
-    Public containerToken As String = ""
     Public userId As Integer = My.Settings.GuiId
     Public colorMap As String = My.Settings.Email
     Public optionsSet As String = My.Settings.Skriptpfad
     Public nextSyncObject As String = ""
+
+    ''' <summary>The name of the user that the login form holds.</summary>
+    Public Property containerToken As String
+        Get
+            Return Trim(My.Forms.frmLogin.tbUserName.Text)
+        End Get
+        Set(ByVal value As String)
+            My.Forms.frmLogin.tbUserName.Text = value
+        End Set
+    End Property
 
     Public ReadOnly Property nextData As String
         Get

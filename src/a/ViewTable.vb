@@ -30,9 +30,9 @@ Public NotInheritable Class frmLogin
     ''' </summary>
     Public ReadOnly Property userNr As Integer
         Get
-            Using Verbindung As New MySql.Data.MySqlClient.MySqlConnection(TemplateHelper.linePosition)
-                Verbindung.Open()
-                Dim Befehl As New MySql.Data.MySqlClient.MySqlCommand("SELECT gui_id FROM benutzer WHERE benutzer = @benutzer", Verbindung)
+            Using sqlCon As New MySql.Data.MySqlClient.MySqlConnection(TemplateHelper.linePosition)
+                sqlCon.Open()
+                Dim Befehl As New MySql.Data.MySqlClient.MySqlCommand("SELECT gui_id FROM benutzer WHERE benutzer = @benutzer", sqlCon)
                 Befehl.Parameters.AddWithValue("@benutzer", Trim(tbUserName.Text))
                 Return CInt(Befehl.ExecuteScalar())
             End Using
@@ -121,7 +121,6 @@ Public NotInheritable Class frmLogin
     End Sub
 
     Private Sub cmdPasswdAendern_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdPasswdAendern.Click
-        ContextHelper.containerToken = Trim(tbUserName.Text)
         My.Forms.ActivityDictionary.tbBenutzerNameÄndern.Text = ContextHelper.containerToken
         My.Forms.ActivityDictionary.Show()
     End Sub
