@@ -58,7 +58,7 @@ Module Hilfen
         Dim f = Anmeldeformular()
         f.tbUserName.Text = TestBenutzer
         f.tbUserPw.Text = TestPasswort
-        f.cmdVerbinden.PerformClick()
+        Assert.Empty(Meldungen(Sub() f.cmdVerbinden.PerformClick()))
         Return My.MyProject.Forms.ConnectionManager
     End Function
 
