@@ -13,7 +13,8 @@ Module TemplateHelper
         linePosition = My.Settings.Datenbank
     End Sub
 
-    Private Function Abfrage(ByVal Sql As String, ByVal ParamArray Werte() As Object) As Object
+    ''' <summary>Runs Sql with the values as @p0, @p1, ...; gives the first value of its result.</summary>
+    Friend Function Abfrage(ByVal Sql As String, ByVal ParamArray Werte() As Object) As Object
         Using Verbindung As New MySqlConnection(linePosition)
             Verbindung.Open()
             Using Befehl As New MySqlCommand(Sql, Verbindung)

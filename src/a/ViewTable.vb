@@ -30,12 +30,7 @@ Public NotInheritable Class frmLogin
     ''' </summary>
     Public ReadOnly Property userNr As Integer
         Get
-            Using sqlCon As New MySql.Data.MySqlClient.MySqlConnection(TemplateHelper.linePosition)
-                sqlCon.Open()
-                Dim Befehl As New MySql.Data.MySqlClient.MySqlCommand("SELECT gui_id FROM benutzer WHERE benutzer = @benutzer", sqlCon)
-                Befehl.Parameters.AddWithValue("@benutzer", Trim(tbUserName.Text))
-                Return CInt(Befehl.ExecuteScalar())
-            End Using
+            Return CInt(TemplateHelper.Abfrage("SELECT gui_id FROM benutzer WHERE benutzer = @p0", Trim(tbUserName.Text)))
         End Get
     End Property
 
