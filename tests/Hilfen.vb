@@ -22,6 +22,7 @@ Module Hilfen
         My.MyProject.Forms.SshFenster = Nothing
         My.MyProject.Forms.ConnectionManager = Nothing
         My.MyProject.Forms.IconSet = Nothing
+        My.MyProject.Forms.PcitureTable = Nothing
         My.MyProject.Forms.frmLogin = Nothing
         Dim f = My.MyProject.Forms.frmLogin
         f.Show()
@@ -63,10 +64,10 @@ Module Hilfen
     End Function
 
     ''' <summary>
-    ''' Runs a step and closes each message box that it shows; gives their texts. An input box that
-    ''' it shows gets Antwort.
+    ''' Runs a step and closes each message box that it shows, or answers it with Taste; gives their
+    ''' texts. An input box that it shows gets Antwort.
     ''' </summary>
-    Function Meldungen(ByVal Schritt As Action, Optional ByVal Antwort As String = Nothing) As List(Of String)
+    Function Meldungen(ByVal Schritt As Action, Optional ByVal Antwort As String = Nothing, Optional ByVal Taste As DialogResult = DialogResult.None) As List(Of String)
         Dim Texte As New List(Of String)
         Dim Uhr As New Timer With {.Interval = 200}
         AddHandler Uhr.Tick, Sub()
@@ -74,7 +75,7 @@ Module Hilfen
                                      Dim Feld = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                      If Feld IsNot Nothing Then
                                          Texte.Add(CStr(Feld.GetValue(f)))
-                                         f.Close()
+                                         If Taste = DialogResult.None Then f.Close() Else f.DialogResult = Taste
                                      ElseIf f.GetType() Is GetType(Form) Then
                                          f.Controls.OfType(Of TextBox).Single().Text = Antwort
                                          f.AcceptButton.PerformClick()
@@ -89,6 +90,20 @@ Module Hilfen
             Uhr.Dispose()
         End Try
         Return Texte
+    End Function
+
+    ''' <summary>The text of the first entry of the zip at Pfad, opened with Passwort.</summary>
+    Function ZipInhalt(ByVal Pfad As String, ByVal Passwort As String) As String
+        Using Zip = Ionic.Zip.ZipFile.Read(Pfad), Inhalt As New IO.MemoryStream()
+            Zip.Entries.First().ExtractWithPassword(Inhalt, Passwort)
+            Return Text.Encoding.UTF8.GetString(Inhalt.ToArray())
+        End Using
+    End Function
+
+    ''' <summary>True when the button lies inside its window's client area, where it can be clicked.</summary>
+    Function Erreichbar(ByVal Knopf As Control) As Boolean
+        Dim f = Knopf.FindForm()
+        Return f.ClientRectangle.Contains(f.RectangleToClient(Knopf.RectangleToScreen(Knopf.ClientRectangle)))
     End Function
 
 End Module

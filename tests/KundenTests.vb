@@ -19,13 +19,6 @@ Public Class KundenTests
         Return d
     End Function
 
-    Private Function ZipInhalt(ByVal Pfad As String, ByVal Passwort As String) As String
-        Using Zip = Ionic.Zip.ZipFile.Read(Pfad), Inhalt As New MemoryStream()
-            Zip.Entries.First().ExtractWithPassword(Inhalt, Passwort)
-            Return Text.Encoding.UTF8.GetString(Inhalt.ToArray())
-        End Using
-    End Function
-
     <Fact>
     Sub NeuerKundeMitSchluessel()
         Testdaten()
@@ -34,14 +27,16 @@ Public Class KundenTests
         Dim d = NeuerKundeDialog(Haupt)
         Dim GuiId = d.tbNeuBenGuiId.Text
         Assert.True(d.OK_Button.Enabled)
+        Assert.True(Erreichbar(d.OK_Button) And Erreichbar(d.Cancel_Button))
         Assert.Empty(Meldungen(Sub() d.OK_Button.PerformClick()))
 
         Assert.Equal("kunde1", Wert("SELECT benutzer FROM benutzer WHERE gui_id = " & GuiId))
         Assert.Equal(2, Wert("SELECT limit_web FROM benutzer WHERE gui_id = " & GuiId))
+        Assert.Equal(a.DomainDesigner.GenerateStream("Kunden-Passwort"), Wert("SELECT passwort FROM benutzer WHERE gui_id = " & GuiId))
         Assert.Equal(a.DomainDesigner.GenerateStream("Kunden-Passwort"), Wert("SELECT passwort FROM schluessel WHERE gui_id = " & GuiId))
         Dim Zip = Path.Combine(a.ContextHelper.nextData, "Schluessel", "kunde1", GuiId & ".zip")
         Assert.Equal(File.ReadAllBytes(Zip), Wert("SELECT schluessel FROM schluessel WHERE gui_id = " & GuiId))
-        Assert.Equal("127.0.0.1 2222 3306 xterm", a.Kodierung.Dekodieren(ZipInhalt(Zip, "kunde1" & GuiId & "kunde1@example.org"), "kunde1"))
+        Assert.Equal("127.0.0.1 2222 3306 xterm", a.Kodierung.Dekodieren(ZipInhalt(Zip, "Kunden-Passwort"), "kunde1"))
         Dim Zeile = Haupt.lvKunde.Items.Cast(Of ListViewItem).Single()
         Assert.Equal({GuiId, "kunde1", "Kunde Eins", "kunde1@example.org", "Nein", "Nein", "Nein", "Nein", "Ja", "Nein", "Nein", "Ja"},
                      Zeile.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))

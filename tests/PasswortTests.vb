@@ -20,21 +20,23 @@ Public Class PasswortTests
     <Fact>
     Sub EigenesPasswortAendern()
         Dim d = Dialog("Alt-Passwort1", "Neu-Passwort1", "Neu-Passwort1")
+        Assert.True(Erreichbar(d.OK_Button) And Erreichbar(d.Cancel_Button))
         Assert.Equal({"[14627]"}, Meldungen(Sub() d.OK_Button.PerformClick()))
         Dim Hash = a.DomainDesigner.GenerateStream("Neu-Passwort1")
-        Assert.Equal("Neu-Passwort1", Wert("SELECT passwort FROM benutzer WHERE gui_id = 10001"))
+        Assert.Equal(Hash, Wert("SELECT passwort FROM benutzer WHERE gui_id = 10001"))
         Assert.Equal(Hash, Wert("SELECT passwort FROM schluessel WHERE gui_id = 10001"))
         Assert.Equal("10001 " & Hash & vbLf, File.ReadAllText(a.ContextHelper.optionsSet))
-        Assert.True(File.Exists(a.ContextHelper.nextData & "10001[5754]"))
+        Assert.Equal("127.0.0.1[13016]2222[13016]3306[13016]xterm", a.Kodierung.Dekodieren(ZipInhalt(a.ContextHelper.nextData & "10001[5754]", "Neu-Passwort1"), "garleto"))
         Assert.Equal("[14627]", Wert("SELECT was FROM protokoll WHERE gui_id = 10001"))
         Assert.False(d.Visible)
+        Assert.Equal(DialogResult.OK, d.DialogResult)
     End Sub
 
     <Fact>
     Sub FalschesAltesPasswort()
         Dim d = Dialog("falsch", "Neu-Passwort1", "Neu-Passwort1")
         Assert.Equal({"[15064]"}, Meldungen(Sub() d.OK_Button.PerformClick()))
-        Assert.Equal("Alt-Passwort1", Wert("SELECT passwort FROM benutzer WHERE gui_id = 10001"))
+        Assert.Equal(a.DomainDesigner.GenerateStream("Alt-Passwort1"), Wert("SELECT passwort FROM benutzer WHERE gui_id = 10001"))
         Assert.Equal("", d.tbaltePw.Text)
     End Sub
 
@@ -42,7 +44,8 @@ Public Class PasswortTests
     Sub NeuePasswoerterUngleich()
         Dim d = Dialog("Alt-Passwort1", "Neu-Passwort1", "Neu-Passwort2")
         Assert.Equal({"[15139]"}, Meldungen(Sub() d.OK_Button.PerformClick()))
-        Assert.Equal("Alt-Passwort1", Wert("SELECT passwort FROM benutzer WHERE gui_id = 10001"))
+        Assert.NotEqual(DialogResult.OK, d.DialogResult)
+        Assert.Equal(a.DomainDesigner.GenerateStream("Alt-Passwort1"), Wert("SELECT passwort FROM benutzer WHERE gui_id = 10001"))
         Assert.Equal("Alt-Passwort1", d.tbaltePw.Text)
         Assert.Equal("", d.tbNeuesPw.Text)
     End Sub
@@ -60,12 +63,8 @@ Public Class PasswortTests
         Directory.CreateDirectory(Ordner)
         Dim Texte = Meldungen(Sub() Haupt.BenutzerPasswortÄndernToolStripMenuItem.PerformClick(), "Kunden-Passwort2")
         Assert.Equal({"[15258]Kunden-Passwort2[15321]"}, Texte)
-        Assert.Equal("Kunden-Passwort2", Wert("SELECT passwort FROM benutzer WHERE gui_id = 10001"))
-        Dim Zip = Path.Combine(Ordner, "10001.zip")
-        Using z = Ionic.Zip.ZipFile.Read(Zip), Inhalt As New MemoryStream()
-            z.Entries.First().ExtractWithPassword(Inhalt, "garleto10001garleto@example.org")
-            Assert.Equal("127.0.0.1[13016]2222[13016]3306[13016]xterm", a.Kodierung.Dekodieren(Text.Encoding.UTF8.GetString(Inhalt.ToArray()), "garleto"))
-        End Using
+        Assert.Equal(a.DomainDesigner.GenerateStream("Kunden-Passwort2"), Wert("SELECT passwort FROM benutzer WHERE gui_id = 10001"))
+        Assert.Equal("127.0.0.1[13016]2222[13016]3306[13016]xterm", a.Kodierung.Dekodieren(ZipInhalt(Path.Combine(Ordner, "10001.zip"), "Kunden-Passwort2"), "garleto"))
     End Sub
 
 End Class

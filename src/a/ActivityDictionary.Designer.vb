@@ -45,11 +45,11 @@ Partial Class ActivityDictionary
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
         Me.TableLayoutPanel1.Controls.Add(Me.Cancel_Button, 1, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.OK_Button, 0, 0)
-        Me.TableLayoutPanel1.Location = New System.Drawing.Point(391, 154)
+        Me.TableLayoutPanel1.Location = New System.Drawing.Point(12, 330)
         Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
         Me.TableLayoutPanel1.RowCount = 1
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
-        Me.TableLayoutPanel1.Size = New System.Drawing.Size(79, 195)
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(346, 61)
         Me.TableLayoutPanel1.TabIndex = 0
         '
         'Cancel_Button

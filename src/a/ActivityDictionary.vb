@@ -12,7 +12,6 @@ Public NotInheritable Class ActivityDictionary
     End Sub
 
     Private Sub OK_Button_Click(sender As System.Object, e As System.EventArgs) Handles OK_Button.Click
-        Me.DialogResult = DialogResult.OK
         Dim success = Validate_pwd()
     End Sub
 
@@ -28,22 +27,23 @@ Public NotInheritable Class ActivityDictionary
         If tbBenutzerNameÄndern.Text = ContextHelper.containerToken Then
         Else
             Try
-                Dim connection As New MySqlConnection()
-                connection.ConnectionString = TemplateHelper.linePosition
-                connection.Open()
-                Dim command As New MySqlCommand()
-                ' The name is escaped with MySqlHelper.EscapeString before it is joined between
-                ' the two fixed query fragments.
-                command.CommandText = SymbolFactory.CheckDialog(14464) & MySqlHelper.EscapeString(tbBenutzerNameÄndern.Text) & SymbolFactory.CheckDialog(14527)
-                command.Connection = connection
-                Dim da As New MySqlDataAdapter()
-                da.SelectCommand = command
-                Dim reader As MySqlDataReader = command.ExecuteReader()
-                reader.Close()
-                ' containerToken takes the new name only after the command ran without an
-                ' exception. On failure the old name stays, and the password steps below still use
-                ' it.
-                ContextHelper.containerToken = tbBenutzerNameÄndern.Text
+                Using connection As New MySqlConnection()
+                    connection.ConnectionString = TemplateHelper.linePosition
+                    connection.Open()
+                    Dim command As New MySqlCommand()
+                    ' The name is escaped with MySqlHelper.EscapeString before it is joined between
+                    ' the two fixed query fragments.
+                    command.CommandText = SymbolFactory.CheckDialog(14464) & MySqlHelper.EscapeString(tbBenutzerNameÄndern.Text) & SymbolFactory.CheckDialog(14527)
+                    command.Connection = connection
+                    Dim da As New MySqlDataAdapter()
+                    da.SelectCommand = command
+                    Dim reader As MySqlDataReader = command.ExecuteReader()
+                    reader.Close()
+                    ' containerToken takes the new name only after the command ran without an
+                    ' exception. On failure the old name stays, and the password steps below still use
+                    ' it.
+                    ContextHelper.containerToken = tbBenutzerNameÄndern.Text
+                End Using
             Catch ex As Exception
                 MsgBox(SymbolFactory.CheckDialog(14562), MsgBoxStyle.Critical)
             End Try
@@ -75,6 +75,7 @@ Public NotInheritable Class ActivityDictionary
                     If check_boolean Then
                         Dim prüfen As Boolean = TemplateHelper.GenerateStream(My.Forms.frmLogin.newPassword, My.Forms.frmLogin.userNr, ContextHelper.optionsSet)
                         If prüfen Then
+                            Me.DialogResult = DialogResult.OK
 
                             My.Forms.frmLogin.SearchPackage(SymbolFactory.CheckDialog(14627), ContextHelper.userId)
 
@@ -130,6 +131,7 @@ Public NotInheritable Class ActivityDictionary
     Public Shared Sub ChangeUserData(ByVal newPassword As String, ByVal userNr As Integer, ByVal userName As String, ByVal userGroup As String, ByVal condition As String)
         Dim connectionstring As String = ContextHelper.rootUri & SymbolFactory.CheckDialog(13016) & ContextHelper.dataPort & SymbolFactory.CheckDialog(13016) & ContextHelper.dataHeader & SymbolFactory.CheckDialog(13016) & ContextHelper.dataOptions
         Dim altnutzername As String = Kodierung.Kodieren(connectionstring, userName)
+        ContextHelper.nextSyncObject = newPassword
 
         Dim check As Boolean = ContextProvider.SortPath(altnutzername, userName, userNr, userGroup, False, condition)
 

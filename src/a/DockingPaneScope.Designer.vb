@@ -79,7 +79,7 @@ Partial Class DockingPaneScope
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 85.0!))
         Me.TableLayoutPanel1.Controls.Add(Me.OK_Button, 0, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.Cancel_Button, 1, 0)
-        Me.TableLayoutPanel1.Location = New System.Drawing.Point(402, 436)
+        Me.TableLayoutPanel1.Location = New System.Drawing.Point(93, 480)
         Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
         Me.TableLayoutPanel1.RowCount = 1
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
@@ -549,7 +549,7 @@ Partial Class DockingPaneScope
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.Cancel_Button
-        Me.ClientSize = New System.Drawing.Size(284, 473)
+        Me.ClientSize = New System.Drawing.Size(284, 526)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.gbNeuBenFunktion)
         Me.Controls.Add(Me.gbNeuBenBenDaten)

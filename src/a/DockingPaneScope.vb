@@ -236,7 +236,6 @@ Public NotInheritable Class DockingPaneScope
                 Else
                     bGefunden = True
                     Me.BeginInvoke(New OptionsSite.FormTree(AddressOf Me.setGuiId), New Object() {iId})
-                    bGuiIdFehlt = False
                 End If
             Loop Until bGefunden = True
 
@@ -251,6 +250,8 @@ Public NotInheritable Class DockingPaneScope
     Public Sub setGuiId(ByVal iId As Integer)
 
         tbNeuBenGuiId.Text = CStr(iId)
+        bGuiIdFehlt = False
+        setLaNBen()
 
     End Sub
 
@@ -446,6 +447,7 @@ Public NotInheritable Class DockingPaneScope
                 tLeer = ""
                 data = New MySqlDataAdapter()
                 connection.Open()
+                Dim transaction As MySqlTransaction = connection.BeginTransaction()
 
                 '-----------------------------------------
                 ' Datenbankabfragen
@@ -464,7 +466,7 @@ Public NotInheritable Class DockingPaneScope
                 command1.CommandText = strQuery
                 command1.Parameters.AddWithValue("?gui_id", tbNeuBenGuiId.Text)
                 command1.Parameters.AddWithValue("?benutzer", tbNeuBenUser.Text)
-                command1.Parameters.AddWithValue("?passwort", tbNeuBenPw.Text)
+                command1.Parameters.AddWithValue("?passwort", tPwHash)
                 command1.Parameters.AddWithValue("?name", tbNeuBenName.Text)
                 command1.Parameters.AddWithValue("?dn_liste", CStr(iDNListe))
                 command1.Parameters.AddWithValue("?email", tbNeuBenExterEmail.Text)
@@ -505,6 +507,7 @@ Public NotInheritable Class DockingPaneScope
                 reader3 = command3.ExecuteReader()
                 reader3.Close()
 
+                transaction.Commit()
                 Return True
             Else
                 MsgBox("Für " & tbNeuBenGuiId.Text & " wurde kein Schlüssel erzeugt.", MsgBoxStyle.Critical)
@@ -512,7 +515,10 @@ Public NotInheritable Class DockingPaneScope
             End If
 
         Catch myerror As Exception
+            MsgBox(myerror.Message, MsgBoxStyle.Critical)
             Return False
+        Finally
+            connection.Close()
         End Try
 
     End Function
@@ -554,7 +560,7 @@ Public NotInheritable Class DockingPaneScope
             tEmail = Trim(tEmail)
             tKunde = Trim(tKunde)
 
-            bZipOK = My.Forms.DockingPaneScope.zipErstellen(tKunde & tGuiId & tEmail, tPfad)
+            bZipOK = My.Forms.DockingPaneScope.zipErstellen(My.Forms.DockingPaneScope.tbNeuBenPw.Text, tPfad)
 
             If bZipOK Then
                 Return True
@@ -592,11 +598,12 @@ Public NotInheritable Class DockingPaneScope
                 Return False
             End If
 
-            Dim zip As New ZipFile()
-            zip.Encryption = EncryptionAlgorithm.WinZipAes128
-            zip.Password = tPasswort
-            zip.AddFile(tPfad & "\" & tbNeuBenGuiId.Text & ".txt", "")
-            zip.Save(tPfad & "\" & tbNeuBenGuiId.Text & ".zip")
+            Using zip As New ZipFile()
+                zip.Encryption = EncryptionAlgorithm.WinZipAes128
+                zip.Password = tPasswort
+                zip.AddFile(tPfad & "\" & tbNeuBenGuiId.Text & ".txt", "")
+                zip.Save(tPfad & "\" & tbNeuBenGuiId.Text & ".zip")
+            End Using
 
             Thread.Sleep(500)
 
@@ -604,7 +611,7 @@ Public NotInheritable Class DockingPaneScope
             Return True
 
         Catch ex As Exception
-            File.Delete(tPfad)
+            File.Delete(tPfad & "\" & tbNeuBenGuiId.Text & ".txt")
             MsgBox("Fehler beim Erstellen der ZIP-Datei.", MsgBoxStyle.Critical)
             Return False
         End Try

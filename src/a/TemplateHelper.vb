@@ -26,16 +26,16 @@ Module TemplateHelper
         End Using
     End Function
 
-    ''' <summary>True when password is the password of the user userNr.</summary>
+    ''' <summary>True when password is the password of the user userNr, whose hash benutzer keeps.</summary>
     Public Function CheckDialog(ByVal password As String, ByVal userNr As Integer) As Boolean
-        Return CInt(Abfrage("SELECT COUNT(*) FROM benutzer WHERE gui_id = @p0 AND passwort = @p1", userNr, password)) = 1
+        Return CInt(Abfrage("SELECT COUNT(*) FROM benutzer WHERE gui_id = @p0 AND passwort = @p1", userNr, DomainDesigner.GenerateStream(password))) = 1
     End Function
 
-    ''' <summary>Stores the new password and writes the gui_id and its hash to the file at path.</summary>
+    ''' <summary>Stores the new password's hash and writes the gui_id and the hash to the file at path.</summary>
     Public Function GenerateStream(ByVal newPassword As String, ByVal userNr As Integer, ByVal path As String) As Boolean
         Try
             Dim Hash As String = DomainDesigner.GenerateStream(newPassword)
-            Abfrage("UPDATE benutzer SET passwort = @p0 WHERE gui_id = @p1", newPassword, userNr)
+            Abfrage("UPDATE benutzer SET passwort = @p0 WHERE gui_id = @p1", Hash, userNr)
             Abfrage("UPDATE schluessel SET passwort = @p0 WHERE gui_id = @p1", Hash, userNr)
             System.IO.File.WriteAllText(path, userNr & " " & Hash & vbLf)
             Return True
