@@ -149,6 +149,8 @@ Public NotInheritable Class PcitureTable
                                                 Nothing)
             sqlCon.Close()
             Return Nothing
+        Finally
+            sqlCon.Close()
         End Try
 
     End Function
@@ -160,8 +162,6 @@ Public NotInheritable Class PcitureTable
         mG.ReadConnectionSettings()
         sqlCon.ConnectionString = mG.sConnectionString
 
-        ' Failures here are not reported; the list keeps whatever names were added before the
-        ' error.
         Try
             sqlCon.Open()
             Dim adapter As MySql.Data.MySqlClient.MySqlDataAdapter
@@ -189,6 +189,11 @@ Public NotInheritable Class PcitureTable
 
         Catch ex As System.Exception
 
+            Dim result As MsgBoxResult = MsgBox(sErrorText & " DB Fehler! " & ex.Message,
+                                                MsgBoxStyle.Exclamation,
+                                                Nothing)
+            sqlCon.Close()
+
         End Try
 
     End Sub
@@ -196,18 +201,27 @@ Public NotInheritable Class PcitureTable
     Private Sub Button1_Click(ByVal sender As Object,
                               ByVal e As System.EventArgs) Handles Button1.Click
 
-        ' CheckWebsite stores the name when it is not found, so the row already exists when the
-        ' second prompt appears.
+        ' CheckWebsite asks before it stores a name that it does not find; a found website is
+        ' given to the selected user when the answer is yes.
         If Me.CheckWebsite(Me.cbNeuWebseitenName.Text) Then
 
             Dim result As MsgBoxResult = MsgBox("Für diesen Auswahl ist bereits eine Website angelegt, möchten Sie diese überschreiben?",
-                                                MsgBoxStyle.Exclamation,
+                                                MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation,
                                                 Nothing)
+            If result = MsgBoxResult.Yes Then
+                Try
+                    Using sqlCon As New MySqlConnection(mG.sConnectionString),
+                          command As New MySqlCommand("UPDATE webseiten SET GUID = @GUID WHERE Webseite = @Webseite", sqlCon)
+                        command.Parameters.AddWithValue("@GUID", Me.tbNeuWebseiteGuiid.Text)
+                        command.Parameters.AddWithValue("@Webseite", Me.cbNeuWebseitenName.Text)
+                        sqlCon.Open()
+                        command.ExecuteNonQuery()
+                    End Using
+                Catch ex As System.Exception
+                    MsgBox(My.Forms.ConnectionManager.sProgramName & " DB Fehler! " & ex.Message, MsgBoxStyle.Exclamation, Nothing)
+                End Try
+            End If
 
-        Else
-            Dim result As MsgBoxResult = MsgBox("Wollen Sie neue Website anlegen?",
-                                                MsgBoxStyle.Exclamation,
-                                                Nothing)
         End If
 
     End Sub
@@ -276,6 +290,9 @@ Public NotInheritable Class PcitureTable
                 ' Closed before the insert for the same one-reader rule; the found path closes it
                 ' before returning.
                 reader2.Close()
+                If MsgBox("Wollen Sie neue Website anlegen?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, Nothing) <> MsgBoxResult.Yes Then
+                    Return False
+                End If
                 adapter3 = New MySql.Data.MySqlClient.MySqlDataAdapter
                 command3 = New MySql.Data.MySqlClient.MySqlCommand
                 command3.Connection = sqlCon
@@ -293,8 +310,10 @@ Public NotInheritable Class PcitureTable
                 reader3.Close()
                 Return False
             Catch ex As System.Exception
-                ' could not load the database
-
+                ' could not store the website
+                Dim result As MsgBoxResult = MsgBox(sErrorText & " DB Fehler! " & ex.Message,
+                                                    MsgBoxStyle.Exclamation,
+                                                    Nothing)
             End Try
 
             sqlCon.Close()
@@ -304,8 +323,10 @@ Public NotInheritable Class PcitureTable
                                                 MsgBoxStyle.Critical,
                                                 Nothing)
 
+        Finally
+            sqlCon.Close()
         End Try
-        ' False is returned both after a successful insert and after a failed one.
+        ' False is returned after a stored, a declined and a failed insert; a failure shows its message.
         Return False
     End Function
 
