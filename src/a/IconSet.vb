@@ -100,9 +100,8 @@ Public NotInheritable Class IconSet
         Me.OpenFileDialog1.FileName = ""
         Dim baal As DialogResult = Me.OpenFileDialog1.ShowDialog()
 
-        ' FileName is cleared before the dialog opens, so cancelling writes an empty string here,
-        ' which removes any earlier path and disables the other window's action.
-        Me.tbSSPfad.Text = Me.OpenFileDialog1.FileName
+        ' Only a chosen file replaces the path; cancelling keeps the earlier one.
+        If baal = DialogResult.OK Then Me.tbSSPfad.Text = Me.OpenFileDialog1.FileName
 
     End Sub
 
