@@ -1,5 +1,5 @@
-' Stand-in for Microsoft.VisualBasic.PowerPacks (not to be had here): only what IconSet's designer
-' calls. A ShapeContainer takes its shapes with Shapes.AddRange and draws their lines.
+' Stand-in for Microsoft.VisualBasic.PowerPacks (not to be had here): only what the designer of
+' DienstdatenFenster calls. A ShapeContainer takes its shapes with Shapes.AddRange and draws their lines.
 Namespace Microsoft.VisualBasic.PowerPacks
 
     Public MustInherit Class Shape

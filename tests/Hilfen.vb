@@ -20,9 +20,9 @@ Module Hilfen
         s.Save()
         a.Verbindung.SshShell = Nothing : a.Verbindung.SshServer = "" : a.Verbindung.SshPort = 0 : a.Verbindung.SshOptionen = ""
         My.MyProject.Forms.SshFenster = Nothing
-        My.MyProject.Forms.ConnectionManager = Nothing
-        My.MyProject.Forms.IconSet = Nothing
-        My.MyProject.Forms.PcitureTable = Nothing
+        My.MyProject.Forms.Hauptfenster = Nothing
+        My.MyProject.Forms.DienstdatenFenster = Nothing
+        My.MyProject.Forms.WebseiteNeu = Nothing
         My.MyProject.Forms.frmLogin = Nothing
         Dim f = My.MyProject.Forms.frmLogin
         f.Show()
@@ -55,12 +55,12 @@ Module Hilfen
     End Function
 
     ''' <summary>Signs in with the test account, as the program does, and gives the main window.</summary>
-    Function Angemeldet() As GARLETO_Zugang.ConnectionManager
+    Function Angemeldet() As GARLETO_Zugang.Hauptfenster
         Dim f = Anmeldeformular()
         f.tbUserName.Text = TestBenutzer
         f.tbUserPw.Text = TestPasswort
         Assert.Empty(Meldungen(Sub() f.cmdVerbinden.PerformClick()))
-        Return My.MyProject.Forms.ConnectionManager
+        Return My.MyProject.Forms.Hauptfenster
     End Function
 
     ''' <summary>

@@ -3,9 +3,9 @@ Imports System.IO
 Public Class KundenTests
 
     ''' <summary>Opens "Benutzer neu" in the main window and fills the new customer's data.</summary>
-    Private Function NeuerKundeDialog(ByVal Haupt As GARLETO_Zugang.ConnectionManager) As a.DockingPaneScope
+    Private Function NeuerKundeDialog(ByVal Haupt As GARLETO_Zugang.Hauptfenster) As a.BenutzerNeu
         Haupt.BenutzerNeuToolStripMenuItem.PerformClick()
-        Dim d = My.MyProject.Forms.DockingPaneScope
+        Dim d = My.MyProject.Forms.BenutzerNeu
         Dim Ende = DateTime.Now.AddSeconds(10)
         Do While d.tbNeuBenGuiId.Text = "" And DateTime.Now < Ende
             Application.DoEvents()

@@ -3,13 +3,13 @@ Imports System.IO
 Public Class PasswortTests
 
     ''' <summary>"Passwort ändern..." on the login form of the test account, with the three boxes filled.</summary>
-    Private Function Dialog(ByVal Alt As String, ByVal Neu As String, ByVal Wiederholung As String) As a.ActivityDictionary
+    Private Function Dialog(ByVal Alt As String, ByVal Neu As String, ByVal Wiederholung As String) As a.PasswortAendern
         Testdaten()
         Dim f = Anmeldeformular()
         f.tbUserName.Text = TestBenutzer
         f.tbUserPw.Text = TestPasswort
         f.cmdPasswdAendern.PerformClick()
-        Dim d = My.MyProject.Forms.ActivityDictionary
+        Dim d = My.MyProject.Forms.PasswortAendern
         Assert.True(d.Visible)
         d.tbaltePw.Text = Alt
         d.tbNeuesPw.Text = Neu

@@ -7,10 +7,10 @@ Public Class WebseitenTests
     Private Const Verbunden As String = "SELECT VARIABLE_VALUE FROM information_schema.GLOBAL_STATUS WHERE VARIABLE_NAME = 'THREADS_CONNECTED'"
 
     ''' <summary>Signs in with the test account and opens "Webseite neu" in the main window.</summary>
-    Private Function Fenster(Optional ByVal Zusatz As String = "") As GARLETO.PcitureTable
+    Private Function Fenster(Optional ByVal Zusatz As String = "") As GARLETO.WebseiteNeu
         Webseitendaten(Zusatz)
         Angemeldet().cmsWebseiteNeu.PerformClick()
-        Dim w = My.MyProject.Forms.PcitureTable
+        Dim w = My.MyProject.Forms.WebseiteNeu
         Assert.True(w.Visible)
         Return w
     End Function

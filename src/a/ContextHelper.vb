@@ -2,8 +2,8 @@ Imports MySql.Data.MySqlClient
 
 Namespace a
 ''' <summary>
-''' What the customer dialogs share: the signed-in user, the data from IconSet, the data folder and
-''' the connection data that a customer's key carries.
+''' What the customer dialogs share: the signed-in user, the data from DienstdatenFenster, the data
+''' folder and the connection data that a customer's key carries.
 ''' </summary>
 Module ContextHelper
 

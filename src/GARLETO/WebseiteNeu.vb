@@ -6,9 +6,9 @@ Namespace GARLETO
 ''' Window for assigning a website to a user; which user can be picked depends on the values in mG
 ''' read at load time.
 ''' </summary>
-Public NotInheritable Class PcitureTable
+Public NotInheritable Class WebseiteNeu
 
-    Private Sub PcitureTable_Load(ByVal sender As Object,
+    Private Sub WebseiteNeu_Load(ByVal sender As Object,
                                   ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' User ID 1 gets the full user list. Group 1 gets only its own name, locked, and may only
@@ -41,7 +41,7 @@ Public NotInheritable Class PcitureTable
 
     Private Sub LoadUserNames()
 
-        Dim sErrorText As String = My.Forms.ConnectionManager.sProgramName
+        Dim sErrorText As String = My.Forms.Hauptfenster.sProgramName
         Dim sqlCon As New MySqlConnection
         mG.ReadConnectionSettings()
         sqlCon.ConnectionString = mG.sConnectionString
@@ -113,7 +113,7 @@ Public NotInheritable Class PcitureTable
 
     Private Function GetGuid(ByVal sUserName As String) As String
 
-        Dim sErrorText As String = My.Forms.ConnectionManager.sProgramName
+        Dim sErrorText As String = My.Forms.Hauptfenster.sProgramName
         Dim sqlCon As New MySqlConnection
         mG.ReadConnectionSettings()
         sqlCon.ConnectionString = mG.sConnectionString
@@ -157,7 +157,7 @@ Public NotInheritable Class PcitureTable
 
     Private Sub LoadWebsiteNames()
 
-        Dim sErrorText As String = My.Forms.ConnectionManager.sProgramName
+        Dim sErrorText As String = My.Forms.Hauptfenster.sProgramName
         Dim sqlCon As New MySqlConnection
         mG.ReadConnectionSettings()
         sqlCon.ConnectionString = mG.sConnectionString
@@ -218,7 +218,7 @@ Public NotInheritable Class PcitureTable
                         command.ExecuteNonQuery()
                     End Using
                 Catch ex As System.Exception
-                    MsgBox(My.Forms.ConnectionManager.sProgramName & " DB Fehler! " & ex.Message, MsgBoxStyle.Exclamation, Nothing)
+                    MsgBox(My.Forms.Hauptfenster.sProgramName & " DB Fehler! " & ex.Message, MsgBoxStyle.Exclamation, Nothing)
                 End Try
             End If
 
@@ -228,7 +228,7 @@ Public NotInheritable Class PcitureTable
 
     Private Function CheckWebsite(ByVal sWebseite As String) As Boolean
 
-        Dim sErrorText As String = My.Forms.ConnectionManager.sProgramName
+        Dim sErrorText As String = My.Forms.Hauptfenster.sProgramName
         Dim sqlCon As New MySqlConnection
         mG.ReadConnectionSettings()
         sqlCon.ConnectionString = mG.sConnectionString

@@ -1,9 +1,9 @@
-Public Class IconSetTests
+Public Class DienstdatenFensterTests
 
     <Fact>
     Sub DatenNurVollstaendigGespeichert()
         Anmeldeformular(Email:="")
-        Dim i = My.MyProject.Forms.IconSet
+        Dim i = My.MyProject.Forms.DienstdatenFenster
         Assert.True(i.Visible)
         i.tbExternEmailAdresse.Text = " admin@example.org "
         i.tbGuiId.Text = "10001"
@@ -22,7 +22,7 @@ Public Class IconSetTests
         Assert.Equal(10001, a.ContextHelper.userId)
         Assert.Equal("/tmp/dienst.sh", My.MySettings.Default.Skriptpfad)
 
-        i = My.MyProject.Forms.IconSet
+        i = My.MyProject.Forms.DienstdatenFenster
         i.Show()
         Assert.Equal({"admin@example.org", "10001", "/tmp/dienst.sh"}, {i.tbExternEmailAdresse.Text, i.tbGuiId.Text, i.tbSSPfad.Text})
         i.Close()

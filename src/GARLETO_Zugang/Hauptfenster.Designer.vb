@@ -1,6 +1,6 @@
 Namespace GARLETO_Zugang
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class ConnectionManager
+Partial Class Hauptfenster
     Inherits System.Windows.Forms.Form
 
     'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
@@ -894,7 +894,7 @@ Partial Class ConnectionManager
         Me.llbCronJobAusführen.TabStop = True
         Me.llbCronJobAusführen.Text = "Cron Start und Stop"
         '
-        'ConnectionManager
+        'Hauptfenster
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -909,7 +909,7 @@ Partial Class ConnectionManager
         Me.ForeColor = System.Drawing.Color.Black
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
-        Me.Name = "ConnectionManager"
+        Me.Name = "Hauptfenster"
         Me.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.ShowIcon = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

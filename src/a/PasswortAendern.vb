@@ -4,7 +4,7 @@ Imports Ionic.Zip
 Imports Tamir.SharpSsh
 Imports Tamir.SharpSsh.jsch
 Namespace a
-Public NotInheritable Class ActivityDictionary
+Public NotInheritable Class PasswortAendern
 
     Private Sub AbbrechenKlicked(sender As System.Object, e As System.EventArgs) Handles Cancel_Button.Click
         Me.DialogResult = DialogResult.Cancel

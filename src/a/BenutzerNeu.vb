@@ -4,7 +4,7 @@ Imports System.IO
 Imports System.Text
 Imports Ionic.Zip
 Namespace a
-Public NotInheritable Class DockingPaneScope
+Public NotInheritable Class BenutzerNeu
 
     Inherits System.Windows.Forms.Form
 
@@ -41,7 +41,7 @@ Public NotInheritable Class DockingPaneScope
             bRC = neuenISPConfUserAnlegen()
 
             If bRC = True Then
-                lvItem = My.Forms.ConnectionManager.lvKunde.Items.Add(tbNeuBenGuiId.Text)
+                lvItem = My.Forms.Hauptfenster.lvKunde.Items.Add(tbNeuBenGuiId.Text)
                 lvItem.SubItems.Add(tBenutzer)
                 lvItem.SubItems.Add(tbNeuBenName.Text)
                 lvItem.SubItems.Add(tbNeuBenExterEmail.Text)
@@ -88,7 +88,7 @@ Public NotInheritable Class DockingPaneScope
         setLaNBen()
     End Sub
 
-    Private Sub DockingPaneScope_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub BenutzerNeu_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         If Directory.Exists(ContextHelper.nextData & "\Schluessel") = False Then
             Directory.CreateDirectory(ContextHelper.nextData & "\Schluessel")
@@ -193,7 +193,7 @@ Public NotInheritable Class DockingPaneScope
         ' Initialisierung der MySql-Datab
         '-----------------------------------------
         Dim connection As MySqlConnection
-        Dim tFormWert As String = My.Forms.ConnectionManager.ef
+        Dim tFormWert As String = My.Forms.Hauptfenster.ef
         connection = New MySqlConnection()
         TemplateHelper.CheckDialog()
         connection.ConnectionString = TemplateHelper.linePosition
@@ -396,7 +396,7 @@ Public NotInheritable Class DockingPaneScope
         '-----------------------------------------
         Dim connection As MySqlConnection
         Dim iDns As Integer
-        Dim tFormWert As String = My.Forms.ConnectionManager.ef
+        Dim tFormWert As String = My.Forms.Hauptfenster.ef
         connection = New MySqlConnection()
         TemplateHelper.CheckDialog()
         connection.ConnectionString = TemplateHelper.linePosition
@@ -542,8 +542,8 @@ Public NotInheritable Class DockingPaneScope
         Dim tKunde As String
 
         Try
-            tPfad = ContextHelper.nextData & "\Schluessel\" & My.Forms.DockingPaneScope.tBenutzer
-            tDatei = tPfad & "\" & My.Forms.DockingPaneScope.tbNeuBenGuiId.Text & ".txt"
+            tPfad = ContextHelper.nextData & "\Schluessel\" & My.Forms.BenutzerNeu.tBenutzer
+            tDatei = tPfad & "\" & My.Forms.BenutzerNeu.tbNeuBenGuiId.Text & ".txt"
 
             If Directory.Exists(tPfad) = False Then
                 Directory.CreateDirectory(tPfad)
@@ -554,13 +554,13 @@ Public NotInheritable Class DockingPaneScope
             fs.Write(info, 0, info.Length)
             fs.Close()
 
-            tKunde = My.Forms.DockingPaneScope.tBenutzer
-            tGuiId = My.Forms.DockingPaneScope.tbNeuBenGuiId.Text
-            tEmail = My.Forms.DockingPaneScope.tbNeuBenExterEmail.Text
+            tKunde = My.Forms.BenutzerNeu.tBenutzer
+            tGuiId = My.Forms.BenutzerNeu.tbNeuBenGuiId.Text
+            tEmail = My.Forms.BenutzerNeu.tbNeuBenExterEmail.Text
             tEmail = Trim(tEmail)
             tKunde = Trim(tKunde)
 
-            bZipOK = My.Forms.DockingPaneScope.zipErstellen(My.Forms.DockingPaneScope.tbNeuBenPw.Text, tPfad)
+            bZipOK = My.Forms.BenutzerNeu.zipErstellen(My.Forms.BenutzerNeu.tbNeuBenPw.Text, tPfad)
 
             If bZipOK Then
                 Return True

@@ -1,6 +1,6 @@
 Namespace a
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class ActivityDictionary
+Partial Class PasswortAendern
     Inherits System.Windows.Forms.Form
 
     'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
@@ -136,7 +136,7 @@ Partial Class ActivityDictionary
         Me.lbBenutzernameÄndern.TabIndex = 13
         Me.lbBenutzernameÄndern.Text = "Neuer Benutzername:"
         '
-        'ActivityDictionary
+        'PasswortAendern
         '
         Me.AcceptButton = Me.OK_Button
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -156,7 +156,7 @@ Partial Class ActivityDictionary
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
-        Me.Name = "ActivityDictionary"
+        Me.Name = "PasswortAendern"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = SymbolFactory.CheckDialog(9724)

@@ -182,7 +182,7 @@ Partial Class frmLogin
         Me.Label2.TabIndex = 40
         Me.Label2.Text = "Status:"
         '
-        'ViewTable
+        'frmLogin
         '
         Me.AcceptButton = Me.cmdVerbinden
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -208,7 +208,7 @@ Partial Class frmLogin
         Me.MaximumSize = New System.Drawing.Size(573, 640)
         Me.MinimizeBox = False
         Me.MinimumSize = New System.Drawing.Size(573, 640)
-        Me.Name = "ViewTable"
+        Me.Name = "frmLogin"
         Me.ShowIcon = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Control-Panel (USB-Module)"

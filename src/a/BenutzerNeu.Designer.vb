@@ -1,6 +1,6 @@
 Namespace a
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class DockingPaneScope
+Partial Class BenutzerNeu
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -543,7 +543,7 @@ Partial Class DockingPaneScope
         Me.Label13.Text = "Mit Netz-Liste"
         Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'DockingPaneScope
+        'BenutzerNeu
         '
         Me.AcceptButton = Me.OK_Button
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -557,7 +557,7 @@ Partial Class DockingPaneScope
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.MinimizeBox = False
-        Me.Name = "DockingPaneScope"
+        Me.Name = "BenutzerNeu"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "Neuer Benutzer"

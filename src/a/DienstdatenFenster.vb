@@ -1,7 +1,7 @@
 Imports System.Text.RegularExpressions
 
 Namespace a
-Public NotInheritable Class IconSet
+Public NotInheritable Class DienstdatenFenster
     Public SSPfad As String = ""
 
 #Region "Field"
@@ -54,7 +54,7 @@ Public NotInheritable Class IconSet
         End If
     End Sub
 
-    Private Sub IconSet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DienstdatenFenster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         AssistantProvider.CheckDialog()
     End Sub
 

@@ -1,6 +1,6 @@
 Namespace GARLETO
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class PcitureTable
+Partial Class WebseiteNeu
     Inherits System.Windows.Forms.Form
 
     'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
@@ -106,7 +106,7 @@ Partial Class PcitureTable
         Me.Label3.TabIndex = 68
         Me.Label3.Text = "Label3"
         '
-        'PcitureTable
+        'WebseiteNeu
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -122,7 +122,7 @@ Partial Class PcitureTable
         Me.Controls.Add(Me.cbNeuWebseiteUserName)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
-        Me.Name = "PcitureTable"
+        Me.Name = "WebseiteNeu"
         Me.ShowIcon = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Foto Tabelle"

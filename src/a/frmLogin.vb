@@ -59,7 +59,7 @@ Public NotInheritable Class frmLogin
             If Angemeldet Then
                 My.Forms.SshFenster.Show()
                 GARLETO.mG.Anmelden(Benutzer)
-                My.Forms.ConnectionManager.Show()
+                My.Forms.Hauptfenster.Show()
                 Me.Hide()
                 SaveDisk = True
             Else
@@ -76,7 +76,7 @@ Public NotInheritable Class frmLogin
         End If
     End Sub
 
-    Private Sub ViewTable_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmLogin_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
             If Verbindung.SshShell Is Nothing Then
                 End
@@ -89,7 +89,7 @@ Public NotInheritable Class frmLogin
         End Try
     End Sub
 
-    Private Sub ViewTable_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmLogin_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             If Verbindung.SshShell Is Nothing Then
                 End
@@ -116,8 +116,8 @@ Public NotInheritable Class frmLogin
     End Sub
 
     Private Sub cmdPasswdAendern_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdPasswdAendern.Click
-        My.Forms.ActivityDictionary.tbBenutzerNameÄndern.Text = ContextHelper.containerToken
-        My.Forms.ActivityDictionary.Show()
+        My.Forms.PasswortAendern.tbBenutzerNameÄndern.Text = ContextHelper.containerToken
+        My.Forms.PasswortAendern.Show()
     End Sub
 
     Private Sub cmdSshEinstellungen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdSshEinstellungen.Click
@@ -134,7 +134,7 @@ Public NotInheritable Class frmLogin
         llFehlerSSH.Visible = False
     End Sub
 
-    Private Sub ViewTable_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmLogin_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If My.Forms.SshFenster.Visible Then My.Forms.SshFenster.Close()
         SpracheAnzeigen()
 
@@ -145,7 +145,7 @@ Public NotInheritable Class frmLogin
             SshEinstellungen.Laden()
         End If
         If My.Settings.Email = "" Or My.Settings.GuiId = 0 Or My.Settings.Skriptpfad = "" Then
-            My.Forms.IconSet.Show()
+            My.Forms.DienstdatenFenster.Show()
         End If
 
         If My.Settings.ZugangsdatenSpeichern Then

@@ -1,5 +1,5 @@
 Namespace GARLETO_Zugang
-Partial Public NotInheritable Class ConnectionManager
+Partial Public NotInheritable Class Hauptfenster
 
     Public webCount, mailDomainCount, mailAccountCount, dnsCount, mysqlCount, subDomainCount, ftpCount As Integer
     Public infoText1, infoText2, infoText3, infoText4, infoText5, infoText6, infoText7, infoText8 As String
@@ -9,7 +9,7 @@ Partial Public NotInheritable Class ConnectionManager
 
 
     ''' <summary>
-    ''' Shared, so one value serves every ConnectionManager instance and outlives any single form.
+    ''' Shared, so one value serves every Hauptfenster instance and outlives any single form.
     ''' </summary>
     Public Shared statusText, onlineStatusText As String
     Public Shared stateFlag As Boolean = False
@@ -26,7 +26,7 @@ Partial Public NotInheritable Class ConnectionManager
     Public sProgramName As String = "Control-Panel"
 
     Private Sub cmsWebseiteNeu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmsWebseiteNeu.Click
-        My.Forms.PcitureTable.Show()
+        My.Forms.WebseiteNeu.Show()
     End Sub
 
     Private Sub cmdCloseGARLETO_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdCloseGARLETO.Click
@@ -34,7 +34,7 @@ Partial Public NotInheritable Class ConnectionManager
     End Sub
 
     Private Sub BenutzerNeuToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BenutzerNeuToolStripMenuItem.Click
-        My.Forms.DockingPaneScope.Show()
+        My.Forms.BenutzerNeu.Show()
     End Sub
 
     ''' <summary>
@@ -45,7 +45,7 @@ Partial Public NotInheritable Class ConnectionManager
         Dim Kunde As ListViewItem = lvKunde.SelectedItems(0)
         Dim Passwort As String = InputBox("Neues Passwort für " & Kunde.SubItems(1).Text & ":")
         If Passwort = "" Then Return
-        a.ActivityDictionary.ChangeUserData(Passwort, CInt(Kunde.Text), Kunde.SubItems(1).Text, Kunde.SubItems(3).Text,
+        a.PasswortAendern.ChangeUserData(Passwort, CInt(Kunde.Text), Kunde.SubItems(1).Text, Kunde.SubItems(3).Text,
             a.ContextHelper.nextData & "\Schluessel\" & Kunde.SubItems(1).Text & "\" & Kunde.Text & ".zip")
     End Sub
 
