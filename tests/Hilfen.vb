@@ -48,7 +48,7 @@ Module Hilfen
 
     ''' <summary>A value of the customer database, or of the one given.</summary>
     Function Wert(ByVal Sql As String, Optional ByVal Datenbank As String = Nothing) As Object
-        Using c As New MySql.Data.MySqlClient.MySqlConnection(If(Datenbank, a.TemplateHelper.linePosition))
+        Using c As New MySql.Data.MySqlClient.MySqlConnection(If(Datenbank, a.Kundendatenbank.Verbindungstext))
             c.Open()
             Return New MySql.Data.MySqlClient.MySqlCommand(Sql, c).ExecuteScalar()
         End Using

@@ -22,7 +22,7 @@ Public Class PasswortTests
         Dim d = Dialog("Alt-Passwort1", "Neu-Passwort1", "Neu-Passwort1")
         Assert.True(Erreichbar(d.OK_Button) And Erreichbar(d.Cancel_Button))
         Assert.Equal({"[14627]"}, Meldungen(Sub() d.OK_Button.PerformClick()))
-        Dim Hash = a.DomainDesigner.GenerateStream("Neu-Passwort1")
+        Dim Hash = a.PasswortHash.Berechnen("Neu-Passwort1")
         Assert.Equal(Hash, Wert("SELECT passwort FROM benutzer WHERE gui_id = 10001"))
         Assert.Equal(Hash, Wert("SELECT passwort FROM schluessel WHERE gui_id = 10001"))
         Assert.Equal("10001 " & Hash & vbLf, File.ReadAllText(a.ContextHelper.optionsSet))
@@ -36,7 +36,7 @@ Public Class PasswortTests
     Sub FalschesAltesPasswort()
         Dim d = Dialog("falsch", "Neu-Passwort1", "Neu-Passwort1")
         Assert.Equal({"[15064]"}, Meldungen(Sub() d.OK_Button.PerformClick()))
-        Assert.Equal(a.DomainDesigner.GenerateStream("Alt-Passwort1"), Wert("SELECT passwort FROM benutzer WHERE gui_id = 10001"))
+        Assert.Equal(a.PasswortHash.Berechnen("Alt-Passwort1"), Wert("SELECT passwort FROM benutzer WHERE gui_id = 10001"))
         Assert.Equal("", d.tbaltePw.Text)
     End Sub
 
@@ -45,7 +45,7 @@ Public Class PasswortTests
         Dim d = Dialog("Alt-Passwort1", "Neu-Passwort1", "Neu-Passwort2")
         Assert.Equal({"[15139]"}, Meldungen(Sub() d.OK_Button.PerformClick()))
         Assert.NotEqual(DialogResult.OK, d.DialogResult)
-        Assert.Equal(a.DomainDesigner.GenerateStream("Alt-Passwort1"), Wert("SELECT passwort FROM benutzer WHERE gui_id = 10001"))
+        Assert.Equal(a.PasswortHash.Berechnen("Alt-Passwort1"), Wert("SELECT passwort FROM benutzer WHERE gui_id = 10001"))
         Assert.Equal("Alt-Passwort1", d.tbaltePw.Text)
         Assert.Equal("", d.tbNeuesPw.Text)
     End Sub
@@ -63,7 +63,7 @@ Public Class PasswortTests
         Directory.CreateDirectory(Ordner)
         Dim Texte = Meldungen(Sub() Haupt.BenutzerPasswortÄndernToolStripMenuItem.PerformClick(), "Kunden-Passwort2")
         Assert.Equal({"[15258]Kunden-Passwort2[15321]"}, Texte)
-        Assert.Equal(a.DomainDesigner.GenerateStream("Kunden-Passwort2"), Wert("SELECT passwort FROM benutzer WHERE gui_id = 10001"))
+        Assert.Equal(a.PasswortHash.Berechnen("Kunden-Passwort2"), Wert("SELECT passwort FROM benutzer WHERE gui_id = 10001"))
         Assert.Equal("127.0.0.1[13016]2222[13016]3306[13016]xterm", a.Kodierung.Dekodieren(ZipInhalt(Path.Combine(Ordner, "10001.zip"), "Kunden-Passwort2"), "garleto"))
     End Sub
 

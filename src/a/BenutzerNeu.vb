@@ -36,7 +36,7 @@ Public NotInheritable Class BenutzerNeu
         If bFehlt = True Then
             MsgBox("Bitte für jede gewählte Funktion eine Anzahl größer 0 eingeben.", MsgBoxStyle.Exclamation)
         Else
-            TemplateHelper.t.Items.Add(tbNeuBenGuiId.Text)
+            Kundendatenbank.GuiIds.Items.Add(tbNeuBenGuiId.Text)
 
             bRC = neuenISPConfUserAnlegen()
 
@@ -54,9 +54,9 @@ Public NotInheritable Class BenutzerNeu
                 lvItem.SubItems.Add(CStr(cbNeuBenFtp.SelectedItem))
                 lvItem.SubItems.Add("Ja")
                 lvItem = Nothing
-                TemplateHelper.SortPath(tBenutzer & ": Anlage des neuen Benutzers ist OK.", ContextHelper.userId)
+                Kundendatenbank.Protokollieren(tBenutzer & ": Anlage des neuen Benutzers ist OK.", ContextHelper.userId)
             Else
-                TemplateHelper.SortPath(tBenutzer & ": Anlage des neuen Benutzers ist NICHT OK.", ContextHelper.userId)
+                Kundendatenbank.Protokollieren(tBenutzer & ": Anlage des neuen Benutzers ist NICHT OK.", ContextHelper.userId)
                 MsgBox(tBenutzer & ": Anlage des neuen Benutzers ist NICHT OK.", MsgBoxStyle.Critical)
             End If
 
@@ -195,8 +195,8 @@ Public NotInheritable Class BenutzerNeu
         Dim connection As MySqlConnection
         Dim tFormWert As String = My.Forms.Hauptfenster.ef
         connection = New MySqlConnection()
-        TemplateHelper.CheckDialog()
-        connection.ConnectionString = TemplateHelper.linePosition
+        Kundendatenbank.VerbindungLaden()
+        connection.ConnectionString = Kundendatenbank.Verbindungstext
 
         Dim lbIds As ListBox
         Dim rnd As Random
@@ -235,7 +235,7 @@ Public NotInheritable Class BenutzerNeu
                     iId = rnd.Next(10000, 60000)
                 Else
                     bGefunden = True
-                    Me.BeginInvoke(New OptionsSite.FormTree(AddressOf Me.setGuiId), New Object() {iId})
+                    Me.BeginInvoke(New Delegaten.GuiIdSetzen(AddressOf Me.setGuiId), New Object() {iId})
                 End If
             Loop Until bGefunden = True
 
@@ -398,8 +398,8 @@ Public NotInheritable Class BenutzerNeu
         Dim iDns As Integer
         Dim tFormWert As String = My.Forms.Hauptfenster.ef
         connection = New MySqlConnection()
-        TemplateHelper.CheckDialog()
-        connection.ConnectionString = TemplateHelper.linePosition
+        Kundendatenbank.VerbindungLaden()
+        connection.ConnectionString = Kundendatenbank.Verbindungstext
 
         Dim iFtp As Integer
         Dim iMaiDom As Integer = setJaNeinFlag(CStr(cbNeuBenMaiDom.SelectedItem))
@@ -437,7 +437,7 @@ Public NotInheritable Class BenutzerNeu
             tZipDatei = ContextHelper.nextData & "\Schluessel\" & tBenutzer & "\" & tbNeuBenGuiId.Text & ".zip"
             bSchluessel = File.ReadAllBytes(tZipDatei)
 
-            tPwHash = DomainDesigner.GenerateStream(tbNeuBenPw.Text)
+            tPwHash = PasswortHash.Berechnen(tbNeuBenPw.Text)
 
             iKundenInfo = setKundenInfoFlag()
 

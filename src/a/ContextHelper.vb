@@ -42,7 +42,7 @@ Module ContextHelper
 
     Public ReadOnly Property dataHeader As String
         Get
-            Return CStr(New MySqlConnectionStringBuilder(TemplateHelper.linePosition).Port)
+            Return CStr(New MySqlConnectionStringBuilder(Kundendatenbank.Verbindungstext).Port)
         End Get
     End Property
 

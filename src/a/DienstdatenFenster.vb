@@ -42,20 +42,20 @@ Public NotInheritable Class DienstdatenFenster
 
         Else
 
-            Dim mail As String = GroupSet.CheckDialog(Me.tbExternEmailAdresse.Text)
-            ContextHelper.userId = ConnectionList.CheckDialog(Me.tbGuiId.Text)
+            Dim mail As String = EmailEingabe.Bereinigt(Me.tbExternEmailAdresse.Text)
+            ContextHelper.userId = GuiIdEingabe.AlsZahl(Me.tbGuiId.Text)
             ContextHelper.colorMap = mail
             ContextHelper.optionsSet = Me.tbSSPfad.Text
 
-            DeploymentSite.CheckDialog()
+            DienstdatenSpeicher.Speichern()
 
-            ProjectCollection.CheckDialog(Me)
+            Formulare.Schliessen(Me)
 
         End If
     End Sub
 
     Private Sub DienstdatenFenster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        AssistantProvider.CheckDialog()
+        DienstdatenAnzeige.Laden()
     End Sub
 
     Private Sub tbGuiId_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) _

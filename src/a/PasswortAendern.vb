@@ -28,7 +28,7 @@ Public NotInheritable Class PasswortAendern
         Else
             Try
                 Using connection As New MySqlConnection()
-                    connection.ConnectionString = TemplateHelper.linePosition
+                    connection.ConnectionString = Kundendatenbank.Verbindungstext
                     connection.Open()
                     Dim command As New MySqlCommand()
                     ' The name is escaped with MySqlHelper.EscapeString before it is joined between
@@ -61,19 +61,19 @@ Public NotInheritable Class PasswortAendern
             ' frmLogin are still cleared.
             If Not My.Forms.frmLogin.newPassword = "" Then
 
-                Dim check As Boolean = TemplateHelper.CheckDialog(My.Forms.frmLogin.oldPassword, My.Forms.frmLogin.userNr)
+                Dim check As Boolean = Kundendatenbank.PasswortPruefen(My.Forms.frmLogin.oldPassword, My.Forms.frmLogin.userNr)
                 If check Then
                     ContextHelper.nextSyncObject = My.Forms.frmLogin.newPassword
                     Dim connectionstring As String = ContextHelper.rootUri & SymbolFactory.CheckDialog(13016) & ContextHelper.dataPort & SymbolFactory.CheckDialog(13016) & ContextHelper.dataHeader & SymbolFactory.CheckDialog(13016) & ContextHelper.dataOptions
                     Dim altnutzername As String = Kodierung.Kodieren(connectionstring, ContextHelper.containerToken)
 
 
-                    Dim check_boolean As Boolean = ContextProvider.SortPath(altnutzername, ContextHelper.containerToken, ContextHelper.userId, ContextHelper.colorMap, False, ContextHelper.nextData & ContextHelper.userId & SymbolFactory.CheckDialog(5754))
+                    Dim check_boolean As Boolean = SchluesselZip.Speichern(altnutzername, ContextHelper.containerToken, ContextHelper.userId, ContextHelper.colorMap, False, ContextHelper.nextData & ContextHelper.userId & SymbolFactory.CheckDialog(5754))
 
-                    ' The password is written only after SortPath succeeds. If it fails, nothing
-                    ' is written and the dialog stays open.
+                    ' The password is written only after SchluesselZip.Speichern succeeds. If it fails,
+                    ' nothing is written and the dialog stays open.
                     If check_boolean Then
-                        Dim prüfen As Boolean = TemplateHelper.GenerateStream(My.Forms.frmLogin.newPassword, My.Forms.frmLogin.userNr, ContextHelper.optionsSet)
+                        Dim prüfen As Boolean = Kundendatenbank.PasswortSpeichern(My.Forms.frmLogin.newPassword, My.Forms.frmLogin.userNr, ContextHelper.optionsSet)
                         If prüfen Then
                             Me.DialogResult = DialogResult.OK
 
@@ -133,10 +133,10 @@ Public NotInheritable Class PasswortAendern
         Dim altnutzername As String = Kodierung.Kodieren(connectionstring, userName)
         ContextHelper.nextSyncObject = newPassword
 
-        Dim check As Boolean = ContextProvider.SortPath(altnutzername, userName, userNr, userGroup, False, condition)
+        Dim check As Boolean = SchluesselZip.Speichern(altnutzername, userName, userNr, userGroup, False, condition)
 
         If check Then
-            Dim changed As Boolean = TemplateHelper.GenerateStream(newPassword, userNr, ContextHelper.nextData & SymbolFactory.CheckDialog(5735) & userNr & SymbolFactory.CheckDialog(7678))
+            Dim changed As Boolean = Kundendatenbank.PasswortSpeichern(newPassword, userNr, ContextHelper.nextData & SymbolFactory.CheckDialog(5735) & userNr & SymbolFactory.CheckDialog(7678))
             If changed Then
                 My.Forms.frmLogin.SearchPackage(SymbolFactory.CheckDialog(14627), ContextHelper.userId)
                 MessageBox.Show(SymbolFactory.CheckDialog(15258) & newPassword & SymbolFactory.CheckDialog(15321))

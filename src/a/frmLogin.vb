@@ -30,12 +30,12 @@ Public NotInheritable Class frmLogin
     ''' </summary>
     Public ReadOnly Property userNr As Integer
         Get
-            Return CInt(TemplateHelper.Abfrage("SELECT gui_id FROM benutzer WHERE benutzer = @p0", Trim(tbUserName.Text)))
+            Return CInt(Kundendatenbank.Abfrage("SELECT gui_id FROM benutzer WHERE benutzer = @p0", Trim(tbUserName.Text)))
         End Get
     End Property
 
     Public Sub SearchPackage(ByVal text As String, ByVal guiId As Integer)
-        TemplateHelper.SortPath(text, guiId)
+        Kundendatenbank.Protokollieren(text, guiId)
     End Sub
 
     Private Sub cmdVerbinden_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdVerbinden.Click

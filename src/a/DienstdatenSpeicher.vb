@@ -1,7 +1,7 @@
 Namespace a
 ''' <summary>Saves ContextHelper's e-mail, GUI-ID and script path.</summary>
-Module DeploymentSite
-    Public Sub CheckDialog()
+Module DienstdatenSpeicher
+    Public Sub Speichern()
         My.Settings.Email = ContextHelper.colorMap
         My.Settings.GuiId = ContextHelper.userId
         My.Settings.Skriptpfad = ContextHelper.optionsSet

@@ -2,13 +2,13 @@ Imports System.Text
 Imports Ionic.Zip
 
 Namespace a
-Module ContextProvider
+Module SchluesselZip
 
     ''' <summary>
     ''' Zips the key as guiId.txt at path with the new password in ContextHelper.nextSyncObject, as a
     ''' new customer's key is zipped with its password.
     ''' </summary>
-    Public Function SortPath(ByVal key As String, ByVal user As String, ByVal guiId As Integer, ByVal email As String, ByVal flag As Boolean, ByVal path As String) As Boolean
+    Public Function Speichern(ByVal key As String, ByVal user As String, ByVal guiId As Integer, ByVal email As String, ByVal flag As Boolean, ByVal path As String) As Boolean
         Try
             Using zip As New ZipFile()
                 zip.Encryption = EncryptionAlgorithm.WinZipAes128

@@ -4,13 +4,13 @@ Namespace Application
  ''' Types declared in a module are reachable without the module name, so callers may refer to these
  ''' delegates by their own names.
  ''' </summary>
- Module OptionsSite
+ Module Delegaten
 
-#Region " OptionsSite Delegates "
+#Region " Delegaten "
 
 	Public Delegate Sub AspectTree(ByVal user As String, ByVal gui As String, ByVal domainname As String, ByVal aktive As String)
 
-	Public Delegate Sub FormTree(ByVal gui As Int32)
+	Public Delegate Sub GuiIdSetzen(ByVal gui As Int32)
 
 	Public Delegate Sub Deployment(ByVal guiid As String, ByVal wer As String, ByVal was As String, ByVal time As String)
 
@@ -23,7 +23,7 @@ Namespace Application
 	Public Delegate Sub MenuManager(ByVal guiid As String, ByVal ex_ma As String, ByVal ma_do As String, ByVal ma_ko As String, ByVal d_n_s As String, ByVal My_SQl As String, ByVal W_e_B As String, ByVal Sub_Dom As String, ByVal F_d_P As String, ByVal Akt_iv As String)
 
 	''' <summary>
-	''' guiid is Int32 here and in FormTree but String elsewhere.
+	''' guiid is Int32 here and in GuiIdSetzen but String elsewhere.
 	''' </summary>
 	Public Delegate Sub SolutionFactory(ByVal meldung As String, ByVal guiid As Int32)
 #End Region
