@@ -60,10 +60,10 @@ Public Class AnmeldungTests
         f.cbSprachSettings.SelectedItem = "Englisch"
         Assert.Equal("&Sign in", f.cmdVerbinden.Text)
         Assert.Equal("Englisch", My.MySettings.Default.Sprache)
-        Assert.StartsWith("Signing in", f.NewClient)
+        Assert.StartsWith("Signing in", f.HilfeFrage)
         f.cbSprachSettings.SelectedItem = "Deutsch"
         Assert.Equal("&Anmelden", f.cmdVerbinden.Text)
-        Assert.StartsWith("Die Anmeldung", f.NewClient)
+        Assert.StartsWith("Die Anmeldung", f.HilfeFrage)
     End Sub
 
     <Fact>

@@ -36,9 +36,9 @@ Module Hilfen
         Dim Ordner = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         IO.Directory.CreateDirectory(Ordner)
         Environment.CurrentDirectory = Ordner
-        a.ContextHelper.optionsSet = IO.Path.Combine(Ordner, "dienst.sh")
+        a.ContextHelper.skriptpfad = IO.Path.Combine(Ordner, "dienst.sh")
         a.ContextHelper.userId = 10001
-        a.ContextHelper.colorMap = "garleto@example.org"
+        a.ContextHelper.externeEmail = "garleto@example.org"
     End Sub
 
     ''' <summary>The test rows in the website database, with Zusatz run after them.</summary>

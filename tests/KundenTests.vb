@@ -34,7 +34,7 @@ Public Class KundenTests
         Assert.Equal(2, Wert("SELECT limit_web FROM benutzer WHERE gui_id = " & GuiId))
         Assert.Equal(a.PasswortHash.Berechnen("Kunden-Passwort"), Wert("SELECT passwort FROM benutzer WHERE gui_id = " & GuiId))
         Assert.Equal(a.PasswortHash.Berechnen("Kunden-Passwort"), Wert("SELECT passwort FROM schluessel WHERE gui_id = " & GuiId))
-        Dim Zip = Path.Combine(a.ContextHelper.nextData, "Schluessel", "kunde1", GuiId & ".zip")
+        Dim Zip = Path.Combine(a.ContextHelper.datenordner, "Schluessel", "kunde1", GuiId & ".zip")
         Assert.Equal(File.ReadAllBytes(Zip), Wert("SELECT schluessel FROM schluessel WHERE gui_id = " & GuiId))
         Assert.Equal("127.0.0.1 2222 3306 xterm", a.Kodierung.Dekodieren(ZipInhalt(Zip, "Kunden-Passwort"), "kunde1"))
         Dim Zeile = Haupt.lvKunde.Items.Cast(Of ListViewItem).Single()

@@ -46,7 +46,7 @@ Partial Public NotInheritable Class Hauptfenster
         Dim Passwort As String = InputBox("Neues Passwort für " & Kunde.SubItems(1).Text & ":")
         If Passwort = "" Then Return
         a.PasswortAendern.ChangeUserData(Passwort, CInt(Kunde.Text), Kunde.SubItems(1).Text, Kunde.SubItems(3).Text,
-            a.ContextHelper.nextData & "\Schluessel\" & Kunde.SubItems(1).Text & "\" & Kunde.Text & ".zip")
+            a.ContextHelper.datenordner & "\Schluessel\" & Kunde.SubItems(1).Text & "\" & Kunde.Text & ".zip")
     End Sub
 
     Private Sub UnusedEventHandler(ByVal sender As Object, ByVal e As EventArgs)

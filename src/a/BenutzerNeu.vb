@@ -90,8 +90,8 @@ Public NotInheritable Class BenutzerNeu
 
     Private Sub BenutzerNeu_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        If Directory.Exists(ContextHelper.nextData & "\Schluessel") = False Then
-            Directory.CreateDirectory(ContextHelper.nextData & "\Schluessel")
+        If Directory.Exists(ContextHelper.datenordner & "\Schluessel") = False Then
+            Directory.CreateDirectory(ContextHelper.datenordner & "\Schluessel")
         End If
 
         cbNeuBenMaiDom.SelectedItem = "Nein"
@@ -434,7 +434,7 @@ Public NotInheritable Class BenutzerNeu
         Try
             bSchluesselOK = schluesselErzeugen()
 
-            tZipDatei = ContextHelper.nextData & "\Schluessel\" & tBenutzer & "\" & tbNeuBenGuiId.Text & ".zip"
+            tZipDatei = ContextHelper.datenordner & "\Schluessel\" & tBenutzer & "\" & tbNeuBenGuiId.Text & ".zip"
             bSchluessel = File.ReadAllBytes(tZipDatei)
 
             tPwHash = PasswortHash.Berechnen(tbNeuBenPw.Text)
@@ -542,7 +542,7 @@ Public NotInheritable Class BenutzerNeu
         Dim tKunde As String
 
         Try
-            tPfad = ContextHelper.nextData & "\Schluessel\" & My.Forms.BenutzerNeu.tBenutzer
+            tPfad = ContextHelper.datenordner & "\Schluessel\" & My.Forms.BenutzerNeu.tBenutzer
             tDatei = tPfad & "\" & My.Forms.BenutzerNeu.tbNeuBenGuiId.Text & ".txt"
 
             If Directory.Exists(tPfad) = False Then
@@ -577,7 +577,7 @@ Public NotInheritable Class BenutzerNeu
         Dim bRC As Boolean
         Dim tSchluessel As String
 
-        tSchluessel = Kodierung.Kodieren(ContextHelper.rootUri & " " & CStr(ContextHelper.dataPort) & " " & ContextHelper.dataHeader & " " & CStr(ContextHelper.dataOptions), tBenutzer)
+        tSchluessel = Kodierung.Kodieren(ContextHelper.sshServer & " " & CStr(ContextHelper.sshPort) & " " & ContextHelper.datenbankPort & " " & CStr(ContextHelper.sshOptionen), tBenutzer)
 
         bRC = schluesselSpeichern(tSchluessel)
 

@@ -8,12 +8,12 @@ Namespace a
 Module ContextHelper
 
     Public userId As Integer = My.Settings.GuiId
-    Public colorMap As String = My.Settings.Email
-    Public optionsSet As String = My.Settings.Skriptpfad
-    Public nextSyncObject As String = ""
+    Public externeEmail As String = My.Settings.Email
+    Public skriptpfad As String = My.Settings.Skriptpfad
+    Public neuesPasswort As String = ""
 
     ''' <summary>The name of the user that the login form holds.</summary>
-    Public Property containerToken As String
+    Public Property benutzerName As String
         Get
             Return Trim(My.Forms.frmLogin.tbUserName.Text)
         End Get
@@ -22,31 +22,31 @@ Module ContextHelper
         End Set
     End Property
 
-    Public ReadOnly Property nextData As String
+    Public ReadOnly Property datenordner As String
         Get
             Return IO.Path.GetFullPath(My.Settings.Datenordner)
         End Get
     End Property
 
-    Public ReadOnly Property rootUri As String
+    Public ReadOnly Property sshServer As String
         Get
             Return Verbindung.SshServer
         End Get
     End Property
 
-    Public ReadOnly Property dataPort As Integer
+    Public ReadOnly Property sshPort As Integer
         Get
             Return Verbindung.SshPort
         End Get
     End Property
 
-    Public ReadOnly Property dataHeader As String
+    Public ReadOnly Property datenbankPort As String
         Get
             Return CStr(New MySqlConnectionStringBuilder(Kundendatenbank.Verbindungstext).Port)
         End Get
     End Property
 
-    Public ReadOnly Property dataOptions As String
+    Public ReadOnly Property sshOptionen As String
         Get
             Return Verbindung.SshOptionen
         End Get

@@ -7,10 +7,10 @@ Public NotInheritable Class DienstdatenFenster
 #Region "Field"
 
     ''' <summary>
-    ''' This is read once, when the form is constructed. Later changes to nextData do not reach this
-    ''' property.
+    ''' This is read once, when the form is constructed. Later changes to datenordner do not reach
+    ''' this property.
     ''' </summary>
-    Public Property UserMail As String = ContextHelper.nextData
+    Public Property Datenordner As String = ContextHelper.datenordner
 
     Dim regEx As New Regex("")
 
@@ -29,7 +29,7 @@ Public NotInheritable Class DienstdatenFenster
     ''' <summary>
     ''' The values are stored only when all three fields are filled. Otherwise nothing is written.
     ''' </summary>
-    Private Sub test(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSaveVerbindung.Click
+    Private Sub cmdSaveVerbindung_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSaveVerbindung.Click
 
 
         ' Only an empty string counts as missing, so a field holding just spaces passes.
@@ -44,8 +44,8 @@ Public NotInheritable Class DienstdatenFenster
 
             Dim mail As String = EmailEingabe.Bereinigt(Me.tbExternEmailAdresse.Text)
             ContextHelper.userId = GuiIdEingabe.AlsZahl(Me.tbGuiId.Text)
-            ContextHelper.colorMap = mail
-            ContextHelper.optionsSet = Me.tbSSPfad.Text
+            ContextHelper.externeEmail = mail
+            ContextHelper.skriptpfad = Me.tbSSPfad.Text
 
             DienstdatenSpeicher.Speichern()
 
@@ -85,7 +85,7 @@ Public NotInheritable Class DienstdatenFenster
         Handles tbExternEmailAdresse.TextChanged
 
         If My.Forms.frmLogin.tbUserPw.Text <> "" _
-        And ContextHelper.containerToken <> "" _
+        And ContextHelper.benutzerName <> "" _
         And Me.tbExternEmailAdresse.Text <> "" _
         And Me.tbGuiId.Text <> "" _
         And Me.tbSSPfad.Text <> "" Then
@@ -98,10 +98,10 @@ Public NotInheritable Class DienstdatenFenster
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
         Me.OpenFileDialog1.FileName = ""
-        Dim baal As DialogResult = Me.OpenFileDialog1.ShowDialog()
+        Dim Ergebnis As DialogResult = Me.OpenFileDialog1.ShowDialog()
 
         ' Only a chosen file replaces the path; cancelling keeps the earlier one.
-        If baal = DialogResult.OK Then Me.tbSSPfad.Text = Me.OpenFileDialog1.FileName
+        If Ergebnis = DialogResult.OK Then Me.tbSSPfad.Text = Me.OpenFileDialog1.FileName
 
     End Sub
 
@@ -109,7 +109,7 @@ Public NotInheritable Class DienstdatenFenster
         Handles tbSSPfad.TextChanged
 
         If My.Forms.frmLogin.tbUserPw.Text <> "" _
-        And ContextHelper.containerToken <> "" _
+        And ContextHelper.benutzerName <> "" _
         And Me.tbExternEmailAdresse.Text <> "" _
         And Me.tbGuiId.Text <> "" _
         And Me.tbSSPfad.Text <> "" Then

@@ -22,9 +22,9 @@ Public NotInheritable Class PasswortAendern
     ''' a message and logs where shown.
     ''' </summary>
     Private Function Validate_pwd() As Boolean
-        ' The rename runs only when the entered name differs from ContextHelper.containerToken, so
+        ' The rename runs only when the entered name differs from ContextHelper.benutzerName, so
         ' an unchanged name box goes straight to the password checks.
-        If tbBenutzerNameÄndern.Text = ContextHelper.containerToken Then
+        If tbBenutzerNameÄndern.Text = ContextHelper.benutzerName Then
         Else
             Try
                 Using connection As New MySqlConnection()
@@ -39,10 +39,10 @@ Public NotInheritable Class PasswortAendern
                     da.SelectCommand = command
                     Dim reader As MySqlDataReader = command.ExecuteReader()
                     reader.Close()
-                    ' containerToken takes the new name only after the command ran without an
+                    ' benutzerName takes the new name only after the command ran without an
                     ' exception. On failure the old name stays, and the password steps below still use
                     ' it.
-                    ContextHelper.containerToken = tbBenutzerNameÄndern.Text
+                    ContextHelper.benutzerName = tbBenutzerNameÄndern.Text
                 End Using
             Catch ex As Exception
                 MsgBox(SymbolFactory.CheckDialog(14562), MsgBoxStyle.Critical)
@@ -63,25 +63,25 @@ Public NotInheritable Class PasswortAendern
 
                 Dim check As Boolean = Kundendatenbank.PasswortPruefen(My.Forms.frmLogin.oldPassword, My.Forms.frmLogin.userNr)
                 If check Then
-                    ContextHelper.nextSyncObject = My.Forms.frmLogin.newPassword
-                    Dim connectionstring As String = ContextHelper.rootUri & SymbolFactory.CheckDialog(13016) & ContextHelper.dataPort & SymbolFactory.CheckDialog(13016) & ContextHelper.dataHeader & SymbolFactory.CheckDialog(13016) & ContextHelper.dataOptions
-                    Dim altnutzername As String = Kodierung.Kodieren(connectionstring, ContextHelper.containerToken)
+                    ContextHelper.neuesPasswort = My.Forms.frmLogin.newPassword
+                    Dim connectionstring As String = ContextHelper.sshServer & SymbolFactory.CheckDialog(13016) & ContextHelper.sshPort & SymbolFactory.CheckDialog(13016) & ContextHelper.datenbankPort & SymbolFactory.CheckDialog(13016) & ContextHelper.sshOptionen
+                    Dim schluessel As String = Kodierung.Kodieren(connectionstring, ContextHelper.benutzerName)
 
 
-                    Dim check_boolean As Boolean = SchluesselZip.Speichern(altnutzername, ContextHelper.containerToken, ContextHelper.userId, ContextHelper.colorMap, False, ContextHelper.nextData & ContextHelper.userId & SymbolFactory.CheckDialog(5754))
+                    Dim zipGespeichert As Boolean = SchluesselZip.Speichern(schluessel, ContextHelper.benutzerName, ContextHelper.userId, ContextHelper.externeEmail, False, ContextHelper.datenordner & ContextHelper.userId & SymbolFactory.CheckDialog(5754))
 
                     ' The password is written only after SchluesselZip.Speichern succeeds. If it fails,
                     ' nothing is written and the dialog stays open.
-                    If check_boolean Then
-                        Dim prüfen As Boolean = Kundendatenbank.PasswortSpeichern(My.Forms.frmLogin.newPassword, My.Forms.frmLogin.userNr, ContextHelper.optionsSet)
+                    If zipGespeichert Then
+                        Dim prüfen As Boolean = Kundendatenbank.PasswortSpeichern(My.Forms.frmLogin.newPassword, My.Forms.frmLogin.userNr, ContextHelper.skriptpfad)
                         If prüfen Then
                             Me.DialogResult = DialogResult.OK
 
-                            My.Forms.frmLogin.SearchPackage(SymbolFactory.CheckDialog(14627), ContextHelper.userId)
+                            My.Forms.frmLogin.Protokollieren(SymbolFactory.CheckDialog(14627), ContextHelper.userId)
 
                             MessageBox.Show(SymbolFactory.CheckDialog(14627))
                         Else
-                            My.Forms.frmLogin.SearchPackage(SymbolFactory.CheckDialog(14700) & gx, ContextHelper.userId)
+                            My.Forms.frmLogin.Protokollieren(SymbolFactory.CheckDialog(14700) & gx, ContextHelper.userId)
 
                             MessageBox.Show(SymbolFactory.CheckDialog(14793))
 
@@ -89,7 +89,7 @@ Public NotInheritable Class PasswortAendern
                         ' Closes after any write attempt, whether it succeeded or not.
                         Me.Close()
                     Else
-                        My.Forms.frmLogin.SearchPackage(SymbolFactory.CheckDialog(14882) & gx, ContextHelper.userId)
+                        My.Forms.frmLogin.Protokollieren(SymbolFactory.CheckDialog(14882) & gx, ContextHelper.userId)
 
                         MessageBox.Show(SymbolFactory.CheckDialog(14975))
 
@@ -128,24 +128,24 @@ Public NotInheritable Class PasswortAendern
     ''' Takes the user data as arguments instead of this dialog's text boxes, and checks no old
     ''' password. The results are logged and shown as in Validate_pwd.
     ''' </summary>
-    Public Shared Sub ChangeUserData(ByVal newPassword As String, ByVal userNr As Integer, ByVal userName As String, ByVal userGroup As String, ByVal condition As String)
-        Dim connectionstring As String = ContextHelper.rootUri & SymbolFactory.CheckDialog(13016) & ContextHelper.dataPort & SymbolFactory.CheckDialog(13016) & ContextHelper.dataHeader & SymbolFactory.CheckDialog(13016) & ContextHelper.dataOptions
-        Dim altnutzername As String = Kodierung.Kodieren(connectionstring, userName)
-        ContextHelper.nextSyncObject = newPassword
+    Public Shared Sub ChangeUserData(ByVal newPassword As String, ByVal userNr As Integer, ByVal userName As String, ByVal email As String, ByVal zipPfad As String)
+        Dim connectionstring As String = ContextHelper.sshServer & SymbolFactory.CheckDialog(13016) & ContextHelper.sshPort & SymbolFactory.CheckDialog(13016) & ContextHelper.datenbankPort & SymbolFactory.CheckDialog(13016) & ContextHelper.sshOptionen
+        Dim schluessel As String = Kodierung.Kodieren(connectionstring, userName)
+        ContextHelper.neuesPasswort = newPassword
 
-        Dim check As Boolean = SchluesselZip.Speichern(altnutzername, userName, userNr, userGroup, False, condition)
+        Dim check As Boolean = SchluesselZip.Speichern(schluessel, userName, userNr, email, False, zipPfad)
 
         If check Then
-            Dim changed As Boolean = Kundendatenbank.PasswortSpeichern(newPassword, userNr, ContextHelper.nextData & SymbolFactory.CheckDialog(5735) & userNr & SymbolFactory.CheckDialog(7678))
+            Dim changed As Boolean = Kundendatenbank.PasswortSpeichern(newPassword, userNr, ContextHelper.datenordner & SymbolFactory.CheckDialog(5735) & userNr & SymbolFactory.CheckDialog(7678))
             If changed Then
-                My.Forms.frmLogin.SearchPackage(SymbolFactory.CheckDialog(14627), ContextHelper.userId)
+                My.Forms.frmLogin.Protokollieren(SymbolFactory.CheckDialog(14627), ContextHelper.userId)
                 MessageBox.Show(SymbolFactory.CheckDialog(15258) & newPassword & SymbolFactory.CheckDialog(15321))
             Else
-                My.Forms.frmLogin.SearchPackage(SymbolFactory.CheckDialog(14700), ContextHelper.userId)
+                My.Forms.frmLogin.Protokollieren(SymbolFactory.CheckDialog(14700), ContextHelper.userId)
                 MessageBox.Show(SymbolFactory.CheckDialog(14793))
             End If
         Else
-            My.Forms.frmLogin.SearchPackage(SymbolFactory.CheckDialog(14882), ContextHelper.userId)
+            My.Forms.frmLogin.Protokollieren(SymbolFactory.CheckDialog(14882), ContextHelper.userId)
             MessageBox.Show(SymbolFactory.CheckDialog(14975))
         End If
     End Sub

@@ -34,8 +34,8 @@ Module Uebersetzung
             .lbSprachSettings.Text = Texte(9)
             .Label1.Text = Texte(10)
             .Label2.Text = Texte(11)
-            .NewClient = Texte(12)
-            .ActionSet = Texte(13)
+            .HilfeFrage = Texte(12)
+            .HilfeText = Texte(13)
         End With
     End Sub
 

@@ -17,12 +17,12 @@ Public NotInheritable Class frmLogin
     'Hilfen für die logische Reaktion
     Public RootTool As String
     Public SaveJob As String
-    Public NewClient As String
-    Public ActionSet As String
+    Public HilfeFrage As String
+    Public HilfeText As String
     Private MediaService As Integer = 0
     Public GetJobs As Thread
-    Private SaveDisk As Boolean = False
-    Public PreferenceResolver As String = "" 'Text für die Statusanzeige während der Anmeldung
+    Private AnmeldungBeendet As Boolean = False
+    Public StatusText As String = "" 'Text für die Statusanzeige während der Anmeldung
     Public oldPassword, newPassword, newPasswordRepeat As String
 
     ''' <summary>
@@ -34,25 +34,25 @@ Public NotInheritable Class frmLogin
         End Get
     End Property
 
-    Public Sub SearchPackage(ByVal text As String, ByVal guiId As Integer)
+    Public Sub Protokollieren(ByVal text As String, ByVal guiId As Integer)
         Kundendatenbank.Protokollieren(text, guiId)
     End Sub
 
     Private Sub cmdVerbinden_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdVerbinden.Click
         My.Forms.SshFenster.Zuruecksetzen()
 
-        SaveDisk = False
+        AnmeldungBeendet = False
 
         ' The user name is trimmed; the password is used exactly as typed.
         Dim Benutzer As String = Trim(tbUserName.Text)
         ' WarteAnzeige shows this text, prefixed with the port, e.g. "22: Server wird gesucht...".
-        PreferenceResolver = CStr(Verbindung.SshPort) & ": Server wird gesucht..."
+        StatusText = CStr(Verbindung.SshPort) & ": Server wird gesucht..."
         WarteAnzeige()
         Dim Angemeldet As Boolean
         If Verbindung.ServerErreichbar(Verbindung.SshServer) Then
             Verbindung.Benutzer = Benutzer
             Verbindung.Passwort = tbUserPw.Text
-            PreferenceResolver = CStr(Verbindung.SshPort) & ": Anmeldung läuft..."
+            StatusText = CStr(Verbindung.SshPort) & ": Anmeldung läuft..."
             WarteAnzeige()
             ' Credentials are assigned first, and the login is only tried once the server answers.
             Angemeldet = Verbindung.Anmelden()
@@ -61,17 +61,17 @@ Public NotInheritable Class frmLogin
                 GARLETO.mG.Anmelden(Benutzer)
                 My.Forms.Hauptfenster.Show()
                 Me.Hide()
-                SaveDisk = True
+                AnmeldungBeendet = True
             Else
                 llFehlerSSH.Visible = True
                 MessageBox.Show("Die Anmeldung ist fehlgeschlagen. Bitte Benutzername und Passwort prüfen.")
-                SaveDisk = True
+                AnmeldungBeendet = True
                 WarteAnzeige()
             End If
         Else
             llFehlerSSH.Visible = True
             MessageBox.Show("Der SSH-Server ist nicht erreichbar.")
-            SaveDisk = True
+            AnmeldungBeendet = True
             WarteAnzeige()
         End If
     End Sub
@@ -116,7 +116,7 @@ Public NotInheritable Class frmLogin
     End Sub
 
     Private Sub cmdPasswdAendern_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdPasswdAendern.Click
-        My.Forms.PasswortAendern.tbBenutzerNameÄndern.Text = ContextHelper.containerToken
+        My.Forms.PasswortAendern.tbBenutzerNameÄndern.Text = ContextHelper.benutzerName
         My.Forms.PasswortAendern.Show()
     End Sub
 
@@ -125,11 +125,11 @@ Public NotInheritable Class frmLogin
     End Sub
 
     Private Sub llFehlerSSH_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llFehlerSSH.LinkClicked
-        ' NewClient holds the question and ActionSet the follow-up text; the link is hidden
+        ' HilfeFrage holds the question and HilfeText the follow-up text; the link is hidden
         ' whatever the answer.
-        Dim Antwort As Integer = MsgBox(NewClient, MsgBoxStyle.YesNo)
+        Dim Antwort As Integer = MsgBox(HilfeFrage, MsgBoxStyle.YesNo)
         If Antwort = MsgBoxResult.Yes Then
-            MsgBox(ActionSet, MsgBoxStyle.Information)
+            MsgBox(HilfeText, MsgBoxStyle.Information)
         End If
         llFehlerSSH.Visible = False
     End Sub
@@ -228,9 +228,10 @@ Public NotInheritable Class frmLogin
     'Statusanzeige im UI-Thread, bis die Anmeldung abgeschlossen ist
     Public Sub WarteAnzeige()
         My.Forms.SshFenster.Show()
-        ' Paints the current status text; once cmdVerbinden_Click has set SaveDisk it closes SshFenster.
-        If SaveDisk = False Then
-            My.Forms.SshFenster.lbStatus.Text = PreferenceResolver
+        ' Paints the current status text; once cmdVerbinden_Click has set AnmeldungBeendet it closes
+        ' SshFenster.
+        If AnmeldungBeendet = False Then
+            My.Forms.SshFenster.lbStatus.Text = StatusText
             My.Forms.SshFenster.lbStatus.Refresh()
         Else
             My.Forms.SshFenster.Close()
