@@ -46,7 +46,6 @@ Public NotInheritable Class WebseiteNeu
         mG.ReadConnectionSettings()
         sqlCon.ConnectionString = mG.sConnectionString
 
-        Dim adapter As MySql.Data.MySqlClient.MySqlDataAdapter
         Dim command As MySql.Data.MySqlClient.MySqlCommand
         Dim reader As MySqlDataReader
         Dim sql As String
@@ -54,14 +53,12 @@ Public NotInheritable Class WebseiteNeu
 
         Try
             mG.sStatus = "Waehle aus einer Liste aus,wird die derzeit markierte Zeile aktualisiert"
-            adapter = New MySql.Data.MySqlClient.MySqlDataAdapter
             sqlCon.Open()
             ' Every user row is read and its display name resolved through mG.GetUserName.
             sql = "SELECT GUID FROM benutzer"
             command = New MySql.Data.MySqlClient.MySqlCommand
             command.Connection = sqlCon
             command.CommandText = sql
-            adapter.SelectCommand = command
             reader = command.ExecuteReader()
             mG.sStatus = "Fehler!"
             While reader.Read()
@@ -86,9 +83,9 @@ Public NotInheritable Class WebseiteNeu
 
         Catch ex As MySql.Data.MySqlClient.MySqlException
 
-            Dim result As MsgBoxResult = MsgBox(sErrorText & " DB Fehler! " & ex.Message,
-                                                MsgBoxStyle.Exclamation,
-                                                Nothing)
+            MsgBox(sErrorText & " DB Fehler! " & ex.Message,
+                   MsgBoxStyle.Exclamation,
+                   Nothing)
             sqlCon.Close()
 
         End Try
@@ -119,7 +116,6 @@ Public NotInheritable Class WebseiteNeu
         sqlCon.ConnectionString = mG.sConnectionString
 
         Try
-            Dim adapter As New MySql.Data.MySqlClient.MySqlDataAdapter
             sqlCon.Open()
             Dim command As MySql.Data.MySqlClient.MySqlCommand
             Dim reader As MySqlDataReader
@@ -130,7 +126,6 @@ Public NotInheritable Class WebseiteNeu
             command.Connection = sqlCon
             command.CommandText = sql
             command.Parameters.AddWithValue("@UserName", sUserName)
-            adapter.SelectCommand = command
             reader = command.ExecuteReader()
             ' Only the first matching row is used.
             While reader.Read()
@@ -144,9 +139,9 @@ Public NotInheritable Class WebseiteNeu
 
         Catch ex As MySql.Data.MySqlClient.MySqlException
 
-            Dim result As MsgBoxResult = MsgBox(sErrorText & " DB Fehler! " & ex.Message,
-                                                MsgBoxStyle.Exclamation,
-                                                Nothing)
+            MsgBox(sErrorText & " DB Fehler! " & ex.Message,
+                   MsgBoxStyle.Exclamation,
+                   Nothing)
             sqlCon.Close()
             Return Nothing
         Finally
@@ -164,18 +159,15 @@ Public NotInheritable Class WebseiteNeu
 
         Try
             sqlCon.Open()
-            Dim adapter As MySql.Data.MySqlClient.MySqlDataAdapter
             Dim command As MySql.Data.MySqlClient.MySqlCommand
             Dim reader As MySqlDataReader
             Dim sql As String = "SELECT GUID, Webseite FROM webseiten"
             mG.sStatus = "Waehle aus einer Liste aus,wird die derzeit markierte Zeile aktualisiert"
 
             ' lesen
-            adapter = New MySql.Data.MySqlClient.MySqlDataAdapter
             command = New MySql.Data.MySqlClient.MySqlCommand
             command.Connection = sqlCon
             command.CommandText = sql
-            adapter.SelectCommand = command
             reader = command.ExecuteReader()
             While reader.Read()
                 ' Only websites whose GUID column equals the current numeric user ID are offered.
@@ -189,9 +181,9 @@ Public NotInheritable Class WebseiteNeu
 
         Catch ex As System.Exception
 
-            Dim result As MsgBoxResult = MsgBox(sErrorText & " DB Fehler! " & ex.Message,
-                                                MsgBoxStyle.Exclamation,
-                                                Nothing)
+            MsgBox(sErrorText & " DB Fehler! " & ex.Message,
+                   MsgBoxStyle.Exclamation,
+                   Nothing)
             sqlCon.Close()
 
         End Try
@@ -236,7 +228,6 @@ Public NotInheritable Class WebseiteNeu
         Try
             sqlCon.Open()
             Dim lb As ListBox
-            Dim adapter1, adapter2 As MySql.Data.MySqlClient.MySqlDataAdapter
             Dim command1, command2 As MySql.Data.MySqlClient.MySqlCommand
             Dim reader1, reader2 As MySqlDataReader
             ' A name counts as existing if it matches a page name in seiten or a website in
@@ -244,7 +235,6 @@ Public NotInheritable Class WebseiteNeu
             Dim sql1 As String = "SELECT SeitenName FROM seiten"
             Dim sql2 As String = "SELECT Webseite FROM webseiten"
             Dim sql3 As String
-            Dim adapter3 As MySql.Data.MySqlClient.MySqlDataAdapter
             Dim command3 As MySql.Data.MySqlClient.MySqlCommand
             Dim reader3 As MySqlDataReader
 
@@ -252,11 +242,9 @@ Public NotInheritable Class WebseiteNeu
             mG.sStatus = "Waehle aus einer Liste aus,wird die derzeit markierte Zeile aktualisiert.."
 
             ' lesen
-            adapter1 = New MySql.Data.MySqlClient.MySqlDataAdapter
             command1 = New MySql.Data.MySqlClient.MySqlCommand
             command1.Connection = sqlCon
             command1.CommandText = sql1
-            adapter1.SelectCommand = command1
             reader1 = command1.ExecuteReader()
             ' The ListBox only serves as an in-memory list; Contains compares exact,
             ' case-sensitive strings.
@@ -270,11 +258,9 @@ Public NotInheritable Class WebseiteNeu
             reader1.Close()
 
             ' lesen
-            adapter2 = New MySql.Data.MySqlClient.MySqlDataAdapter
             command2 = New MySql.Data.MySqlClient.MySqlCommand
             command2.Connection = sqlCon
             command2.CommandText = sql2
-            adapter2.SelectCommand = command2
             reader2 = command2.ExecuteReader()
             While reader2.Read()
                 lb.Items.Add(reader2("Webseite").ToString())
@@ -293,7 +279,6 @@ Public NotInheritable Class WebseiteNeu
                 If MsgBox("Wollen Sie neue Website anlegen?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, Nothing) <> MsgBoxResult.Yes Then
                     Return False
                 End If
-                adapter3 = New MySql.Data.MySqlClient.MySqlDataAdapter
                 command3 = New MySql.Data.MySqlClient.MySqlCommand
                 command3.Connection = sqlCon
                 command3.CommandText = sql3
@@ -301,7 +286,6 @@ Public NotInheritable Class WebseiteNeu
                 ' name.
                 command3.Parameters.AddWithValue("@GUID", Me.tbNeuWebseiteGuiid.Text)
                 command3.Parameters.AddWithValue("@Webseite", Me.cbNeuWebseitenName.Text)
-                adapter3.SelectCommand = command3
                 ' ExecuteReader runs the INSERT; it returns no rows to read.
                 reader3 = command3.ExecuteReader()
                 While reader3.Read()
@@ -311,17 +295,17 @@ Public NotInheritable Class WebseiteNeu
                 Return False
             Catch ex As System.Exception
                 ' could not store the website
-                Dim result As MsgBoxResult = MsgBox(sErrorText & " DB Fehler! " & ex.Message,
-                                                    MsgBoxStyle.Exclamation,
-                                                    Nothing)
+                MsgBox(sErrorText & " DB Fehler! " & ex.Message,
+                       MsgBoxStyle.Exclamation,
+                       Nothing)
             End Try
 
             sqlCon.Close()
         Catch ex As System.Exception
             ' could not load the database
-            Dim result As MsgBoxResult = MsgBox("Die Datenbank konnte nicht geladen werden.",
-                                                MsgBoxStyle.Critical,
-                                                Nothing)
+            MsgBox("Die Datenbank konnte nicht geladen werden.",
+                   MsgBoxStyle.Critical,
+                   Nothing)
 
         Finally
             sqlCon.Close()

@@ -193,7 +193,6 @@ Public NotInheritable Class BenutzerNeu
         ' Initialisierung der MySql-Datab
         '-----------------------------------------
         Dim connection As MySqlConnection
-        Dim tFormWert As String = My.Forms.Hauptfenster.ef
         connection = New MySqlConnection()
         Kundendatenbank.VerbindungLaden()
         connection.ConnectionString = Kundendatenbank.Verbindungstext
@@ -201,14 +200,12 @@ Public NotInheritable Class BenutzerNeu
         Dim lbIds As ListBox
         Dim rnd As Random
         Dim iId As Integer
-        Dim data As MySqlDataAdapter
         Dim command As MySqlCommand
         Dim reader As MySqlDataReader
         Dim bGefunden As Boolean
         Dim strSelect As String
 
         Try
-            data = New MySqlDataAdapter()
             connection.Open()
 
             strSelect = "SELECT gui_id FROM benutzer"
@@ -216,7 +213,6 @@ Public NotInheritable Class BenutzerNeu
             command = New MySqlCommand()
             command.Connection = connection
             command.CommandText = strSelect
-            data.SelectCommand = command
 
             reader = command.ExecuteReader()
 
@@ -396,7 +392,6 @@ Public NotInheritable Class BenutzerNeu
         '-----------------------------------------
         Dim connection As MySqlConnection
         Dim iDns As Integer
-        Dim tFormWert As String = My.Forms.Hauptfenster.ef
         connection = New MySqlConnection()
         Kundendatenbank.VerbindungLaden()
         connection.ConnectionString = Kundendatenbank.Verbindungstext
@@ -420,7 +415,6 @@ Public NotInheritable Class BenutzerNeu
         Dim tPwHash As String
         Dim bSchluesselOK As Boolean
         Dim tLeer As String
-        Dim data As MySqlDataAdapter
         Dim command1 As MySqlCommand
         Dim command2 As MySqlCommand
         Dim command3 As MySqlCommand
@@ -445,7 +439,6 @@ Public NotInheritable Class BenutzerNeu
 
             If bSchluesselOK Then
                 tLeer = ""
-                data = New MySqlDataAdapter()
                 connection.Open()
                 Dim transaction As MySqlTransaction = connection.BeginTransaction()
 
@@ -478,7 +471,6 @@ Public NotInheritable Class BenutzerNeu
                 command1.Parameters.AddWithValue("?sub_domain", CStr(iSubDom))
                 command1.Parameters.AddWithValue("?ftp", CStr(iFtp))
                 command1.Parameters.AddWithValue("?kunden_info", iKundenInfo)
-                data.SelectCommand = command1
                 reader1 = command1.ExecuteReader()
                 reader1.Close()
 
@@ -492,7 +484,6 @@ Public NotInheritable Class BenutzerNeu
                 command2.Parameters.AddWithValue("?limit_mysql", tbNeuBenMySql.Text)
                 command2.Parameters.AddWithValue("?limit_dns", tbNeuBenDns.Text)
                 command2.Parameters.AddWithValue("?gui_id", tbNeuBenGuiId.Text)
-                data.SelectCommand = command2
                 reader2 = command2.ExecuteReader()
                 reader2.Close()
 
@@ -503,7 +494,6 @@ Public NotInheritable Class BenutzerNeu
                 command3.Parameters.AddWithValue("?gui_id", tbNeuBenGuiId.Text)
                 command3.Parameters.AddWithValue("?passwort", tPwHash)
                 command3.Parameters.Add(pSchluessel)
-                data.SelectCommand = command3
                 reader3 = command3.ExecuteReader()
                 reader3.Close()
 
@@ -533,13 +523,10 @@ Public NotInheritable Class BenutzerNeu
 
     Public Shared Function schluesselSpeichern(ByVal tSchluessel As String) As Boolean
         Dim bZipOK As Boolean
-        Dim tEmail As String
         Dim fs As FileStream
-        Dim tGuiId As String
         Dim info() As Byte
         Dim tPfad As String
         Dim tDatei As String
-        Dim tKunde As String
 
         Try
             tPfad = ContextHelper.datenordner & "\Schluessel\" & My.Forms.BenutzerNeu.tBenutzer
@@ -553,12 +540,6 @@ Public NotInheritable Class BenutzerNeu
             info = New UTF8Encoding(True).GetBytes(tSchluessel)
             fs.Write(info, 0, info.Length)
             fs.Close()
-
-            tKunde = My.Forms.BenutzerNeu.tBenutzer
-            tGuiId = My.Forms.BenutzerNeu.tbNeuBenGuiId.Text
-            tEmail = My.Forms.BenutzerNeu.tbNeuBenExterEmail.Text
-            tEmail = Trim(tEmail)
-            tKunde = Trim(tKunde)
 
             bZipOK = My.Forms.BenutzerNeu.zipErstellen(My.Forms.BenutzerNeu.tbNeuBenPw.Text, tPfad)
 
@@ -577,7 +558,7 @@ Public NotInheritable Class BenutzerNeu
         Dim bRC As Boolean
         Dim tSchluessel As String
 
-        tSchluessel = Kodierung.Kodieren(ContextHelper.sshServer & " " & CStr(ContextHelper.sshPort) & " " & ContextHelper.datenbankPort & " " & CStr(ContextHelper.sshOptionen), tBenutzer)
+        tSchluessel = Kodierung.Kodieren(ContextHelper.sshServer & " " & ContextHelper.sshPort & " " & ContextHelper.datenbankPort & " " & ContextHelper.sshOptionen, tBenutzer)
 
         bRC = schluesselSpeichern(tSchluessel)
 

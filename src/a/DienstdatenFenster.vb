@@ -42,9 +42,8 @@ Public NotInheritable Class DienstdatenFenster
 
         Else
 
-            Dim mail As String = EmailEingabe.Bereinigt(Me.tbExternEmailAdresse.Text)
             ContextHelper.userId = GuiIdEingabe.AlsZahl(Me.tbGuiId.Text)
-            ContextHelper.externeEmail = mail
+            ContextHelper.externeEmail = EmailEingabe.Bereinigt(Me.tbExternEmailAdresse.Text)
             ContextHelper.skriptpfad = Me.tbSSPfad.Text
 
             DienstdatenSpeicher.Speichern()

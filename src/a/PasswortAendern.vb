@@ -12,7 +12,7 @@ Public NotInheritable Class PasswortAendern
     End Sub
 
     Private Sub OK_Button_Click(sender As System.Object, e As System.EventArgs) Handles OK_Button.Click
-        Dim success = Validate_pwd()
+        Validate_pwd()
     End Sub
 
     Public gx As String = ""
@@ -35,8 +35,6 @@ Public NotInheritable Class PasswortAendern
                     ' the two fixed query fragments.
                     command.CommandText = SymbolFactory.CheckDialog(14464) & MySqlHelper.EscapeString(tbBenutzerNameÄndern.Text) & SymbolFactory.CheckDialog(14527)
                     command.Connection = connection
-                    Dim da As New MySqlDataAdapter()
-                    da.SelectCommand = command
                     Dim reader As MySqlDataReader = command.ExecuteReader()
                     reader.Close()
                     ' benutzerName takes the new name only after the command ran without an

@@ -46,13 +46,13 @@ Public NotInheritable Class frmLogin
         ' The user name is trimmed; the password is used exactly as typed.
         Dim Benutzer As String = Trim(tbUserName.Text)
         ' WarteAnzeige shows this text, prefixed with the port, e.g. "22: Server wird gesucht...".
-        StatusText = CStr(Verbindung.SshPort) & ": Server wird gesucht..."
+        StatusText = Verbindung.SshPort & ": Server wird gesucht..."
         WarteAnzeige()
         Dim Angemeldet As Boolean
         If Verbindung.ServerErreichbar(Verbindung.SshServer) Then
             Verbindung.Benutzer = Benutzer
             Verbindung.Passwort = tbUserPw.Text
-            StatusText = CStr(Verbindung.SshPort) & ": Anmeldung läuft..."
+            StatusText = Verbindung.SshPort & ": Anmeldung läuft..."
             WarteAnzeige()
             ' Credentials are assigned first, and the login is only tried once the server answers.
             Angemeldet = Verbindung.Anmelden()
@@ -216,13 +216,11 @@ Public NotInheritable Class frmLogin
     End Sub
 
     Public Function Kodieren(ByRef Eingabe As String, ByVal Schluessel As String) As String
-        Dim Ergebnis As String = Kodierung.Kodieren(Eingabe, Schluessel)
-        Return Ergebnis
+        Return Kodierung.Kodieren(Eingabe, Schluessel)
     End Function
 
     Public Function Dekodieren(ByRef Eingabe As String, ByVal Schluessel As String) As String
-        Dim Ergebnis As String = Kodierung.Dekodieren(Eingabe, Schluessel)
-        Return Ergebnis
+        Return Kodierung.Dekodieren(Eingabe, Schluessel)
     End Function
 
     'Statusanzeige im UI-Thread, bis die Anmeldung abgeschlossen ist
