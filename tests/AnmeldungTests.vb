@@ -75,14 +75,14 @@ Public Class AnmeldungTests
         f.tbUserPw.Text = TestPasswort
         Assert.False(f.cmdVerbinden.Enabled)
         Fenster.tbServer.Text = "127.0.0.1"
-        Fenster.tbPort.Text = "2222"
+        Fenster.tbPort.Text = CStr(SshPort)
         Fenster.tbOptionen.Text = "vt100"
         Fenster.cmdSpeichern.PerformClick()
-        Assert.Equal(2222, a.Verbindung.SshPort)
+        Assert.Equal(SshPort, a.Verbindung.SshPort)
         Assert.Equal("vt100", a.Verbindung.SshOptionen)
         Assert.Equal("127.0.0.1", a.Verbindung.SshServer)
         My.MySettings.Default.Reload()
-        Assert.Equal(2222, My.MySettings.Default.SshPort)
+        Assert.Equal(SshPort, My.MySettings.Default.SshPort)
         f.tbUserPw.Text = ""
         f.tbUserPw.Text = TestPasswort
         Assert.True(f.cmdVerbinden.Enabled)

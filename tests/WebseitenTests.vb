@@ -48,23 +48,23 @@ Public Class WebseitenTests
         Dim Db = My.MySettings.Default.WebseitenDatenbank
 
         w.cbNeuWebseitenName.Text = "neu.example.org"
-        Assert.Equal({Neu}, Meldungen(Sub() w.Button1.PerformClick(), Taste:=DialogResult.No))
+        Assert.Equal({Neu}, Meldungen(Sub() w.cmdSpeichern.PerformClick(), Taste:=DialogResult.No))
         Assert.Equal(3L, Wert("SELECT COUNT(*) FROM webseiten", Db))
-        Assert.Equal({Neu}, Meldungen(Sub() w.Button1.PerformClick(), Taste:=DialogResult.Yes))
+        Assert.Equal({Neu}, Meldungen(Sub() w.cmdSpeichern.PerformClick(), Taste:=DialogResult.Yes))
         Assert.Equal(8, Wert("SELECT GUID FROM webseiten WHERE Webseite = 'neu.example.org'", Db))
 
         w.cbNeuWebseitenName.Text = "startseite"
-        Assert.Equal({Vorhanden}, Meldungen(Sub() w.Button1.PerformClick(), Taste:=DialogResult.No))
+        Assert.Equal({Vorhanden}, Meldungen(Sub() w.cmdSpeichern.PerformClick(), Taste:=DialogResult.No))
         w.cbNeuWebseitenName.Text = "bernd.example.org"
         Dim Verbindungen = Wert(Verbunden)
-        Assert.Equal({Vorhanden}, Meldungen(Sub() w.Button1.PerformClick(), Taste:=DialogResult.No))
+        Assert.Equal({Vorhanden}, Meldungen(Sub() w.cmdSpeichern.PerformClick(), Taste:=DialogResult.No))
         Assert.Equal(7, Wert("SELECT GUID FROM webseiten WHERE Webseite = 'bernd.example.org'", Db))
-        Assert.Equal({Vorhanden}, Meldungen(Sub() w.Button1.PerformClick(), Taste:=DialogResult.Yes))
+        Assert.Equal({Vorhanden}, Meldungen(Sub() w.cmdSpeichern.PerformClick(), Taste:=DialogResult.Yes))
         Assert.Equal(8, Wert("SELECT GUID FROM webseiten WHERE Webseite = 'bernd.example.org'", Db))
         Assert.Equal(Verbindungen, Wert(Verbunden))
         Assert.Equal(4L, Wert("SELECT COUNT(*) FROM webseiten", Db))
 
-        w.Button2.PerformClick()
+        w.cmdSchliessen.PerformClick()
         Assert.False(w.Visible)
     End Sub
 
@@ -73,7 +73,7 @@ Public Class WebseitenTests
         Dim w = Fenster("DELETE FROM benutzer WHERE UserName = 'garleto';")
         Assert.Equal("", w.tbNeuWebseiteGuiid.Text)
         w.cbNeuWebseitenName.Text = "neu.example.org"
-        Dim Texte = Meldungen(Sub() w.Button1.PerformClick(), Taste:=DialogResult.Yes)
+        Dim Texte = Meldungen(Sub() w.cmdSpeichern.PerformClick(), Taste:=DialogResult.Yes)
         Assert.Equal(Neu, Texte(0))
         Assert.StartsWith("Control-Panel DB Fehler! ", Texte(1))
         Assert.Equal(3L, Wert("SELECT COUNT(*) FROM webseiten", My.MySettings.Default.WebseitenDatenbank))

@@ -26,8 +26,8 @@ Partial Class WebseiteNeu
         Me.cbNeuWebseiteUserName = New System.Windows.Forms.ComboBox()
         Me.cbNeuWebseitenName = New System.Windows.Forms.ComboBox()
         Me.tbNeuWebseiteGuiid = New System.Windows.Forms.TextBox()
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.cmdSpeichern = New System.Windows.Forms.Button()
+        Me.cmdSchliessen = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
@@ -61,23 +61,23 @@ Partial Class WebseiteNeu
         Me.tbNeuWebseiteGuiid.TabIndex = 63
         Me.tbNeuWebseiteGuiid.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Button1
+        'cmdSpeichern
         '
-        Me.Button1.Location = New System.Drawing.Point(342, 23)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(156, 23)
-        Me.Button1.TabIndex = 64
-        Me.Button1.Text = "Foto erstellen"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.cmdSpeichern.Location = New System.Drawing.Point(342, 23)
+        Me.cmdSpeichern.Name = "cmdSpeichern"
+        Me.cmdSpeichern.Size = New System.Drawing.Size(156, 23)
+        Me.cmdSpeichern.TabIndex = 64
+        Me.cmdSpeichern.Text = "Foto erstellen"
+        Me.cmdSpeichern.UseVisualStyleBackColor = True
         '
-        'Button2
+        'cmdSchliessen
         '
-        Me.Button2.Location = New System.Drawing.Point(342, 87)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(156, 23)
-        Me.Button2.TabIndex = 65
-        Me.Button2.Text = "Diagramm erstellen"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.cmdSchliessen.Location = New System.Drawing.Point(342, 87)
+        Me.cmdSchliessen.Name = "cmdSchliessen"
+        Me.cmdSchliessen.Size = New System.Drawing.Size(156, 23)
+        Me.cmdSchliessen.TabIndex = 65
+        Me.cmdSchliessen.Text = "Diagramm erstellen"
+        Me.cmdSchliessen.UseVisualStyleBackColor = True
         '
         'Label1
         '
@@ -115,8 +115,8 @@ Partial Class WebseiteNeu
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.cmdSchliessen)
+        Me.Controls.Add(Me.cmdSpeichern)
         Me.Controls.Add(Me.tbNeuWebseiteGuiid)
         Me.Controls.Add(Me.cbNeuWebseitenName)
         Me.Controls.Add(Me.cbNeuWebseiteUserName)
@@ -133,8 +133,8 @@ Partial Class WebseiteNeu
     Friend WithEvents cbNeuWebseiteUserName As System.Windows.Forms.ComboBox
     Friend WithEvents cbNeuWebseitenName As System.Windows.Forms.ComboBox
     Friend WithEvents tbNeuWebseiteGuiid As System.Windows.Forms.TextBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents cmdSpeichern As System.Windows.Forms.Button
+    Friend WithEvents cmdSchliessen As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label

@@ -101,8 +101,8 @@ Public NotInheritable Class WebseiteNeu
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As Object,
-                              ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub cmdSchliessen_Click(ByVal sender As Object,
+                                    ByVal e As System.EventArgs) Handles cmdSchliessen.Click
 
         Me.Close()
 
@@ -190,8 +190,8 @@ Public NotInheritable Class WebseiteNeu
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As Object,
-                              ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub cmdSpeichern_Click(ByVal sender As Object,
+                                   ByVal e As System.EventArgs) Handles cmdSpeichern.Click
 
         ' CheckWebsite asks before it stores a name that it does not find; a found website is
         ' given to the selected user when the answer is yes.

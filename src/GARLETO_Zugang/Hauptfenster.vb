@@ -22,7 +22,6 @@ Partial Public NotInheritable Class Hauptfenster
     ''' </summary>
     Private protocolLoadCount As Integer = 0
     Private knownDomains As New ListBox
-    Public ef As String = ""
     Public sProgramName As String = "Control-Panel"
 
     Private Sub cmsWebseiteNeu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmsWebseiteNeu.Click

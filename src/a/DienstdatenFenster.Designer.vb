@@ -34,7 +34,7 @@ Partial Class DienstdatenFenster
         Me.Label1 = New System.Windows.Forms.Label()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.tbSSPfad = New System.Windows.Forms.TextBox()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.cmdSkriptWaehlen = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'lbverbindungsueberschrieft
@@ -132,14 +132,14 @@ Partial Class DienstdatenFenster
         Me.tbSSPfad.Size = New System.Drawing.Size(243, 20)
         Me.tbSSPfad.TabIndex = 54
         '
-        'Button1
+        'cmdSkriptWaehlen
         '
-        Me.Button1.Location = New System.Drawing.Point(430, 184)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(125, 23)
-        Me.Button1.TabIndex = 55
-        Me.Button1.Text = "Durchsuchen"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.cmdSkriptWaehlen.Location = New System.Drawing.Point(430, 184)
+        Me.cmdSkriptWaehlen.Name = "cmdSkriptWaehlen"
+        Me.cmdSkriptWaehlen.Size = New System.Drawing.Size(125, 23)
+        Me.cmdSkriptWaehlen.TabIndex = 55
+        Me.cmdSkriptWaehlen.Text = "Durchsuchen"
+        Me.cmdSkriptWaehlen.UseVisualStyleBackColor = True
         '
         'DienstdatenFenster
         '
@@ -147,7 +147,7 @@ Partial Class DienstdatenFenster
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(985, 744)
         Me.ControlBox = False
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.cmdSkriptWaehlen)
         Me.Controls.Add(Me.tbSSPfad)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.lbExternEmailAdresse)
@@ -181,6 +181,6 @@ Partial Class DienstdatenFenster
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents tbSSPfad As System.Windows.Forms.TextBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents cmdSkriptWaehlen As System.Windows.Forms.Button
 End Class
 End Namespace

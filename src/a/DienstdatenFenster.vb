@@ -94,7 +94,7 @@ Public NotInheritable Class DienstdatenFenster
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub cmdSkriptWaehlen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSkriptWaehlen.Click
         Me.OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
         Me.OpenFileDialog1.FileName = ""
         Dim Ergebnis As DialogResult = Me.OpenFileDialog1.ShowDialog()

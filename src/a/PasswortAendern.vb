@@ -6,7 +6,7 @@ Imports Tamir.SharpSsh.jsch
 Namespace a
 Public NotInheritable Class PasswortAendern
 
-    Private Sub AbbrechenKlicked(sender As System.Object, e As System.EventArgs) Handles Cancel_Button.Click
+    Private Sub Cancel_Button_Click(sender As System.Object, e As System.EventArgs) Handles Cancel_Button.Click
         Me.DialogResult = DialogResult.Cancel
         Me.Close()
     End Sub
