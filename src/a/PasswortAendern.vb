@@ -1,8 +1,4 @@
-Imports svu = System.Windows.Forms.VisualStyles.VisualStyleElement
 Imports MySql.Data.MySqlClient
-Imports Ionic.Zip
-Imports Tamir.SharpSsh
-Imports Tamir.SharpSsh.jsch
 Namespace a
 Public NotInheritable Class PasswortAendern
 
