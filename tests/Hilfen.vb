@@ -20,7 +20,7 @@ Module Hilfen
         s.Save()
         a.Verbindung.SshShell = Nothing : a.Verbindung.SshServer = "" : a.Verbindung.SshPort = 0 : a.Verbindung.SshOptionen = ""
         My.MyProject.Forms.SshFenster = Nothing
-        My.MyProject.Forms.Hauptfenster = Nothing
+        My.MyProject.Forms.frmMain = Nothing
         My.MyProject.Forms.DienstdatenFenster = Nothing
         My.MyProject.Forms.WebseiteNeu = Nothing
         My.MyProject.Forms.frmLogin = Nothing
@@ -55,12 +55,12 @@ Module Hilfen
     End Function
 
     ''' <summary>Signs in with the test account, as the program does, and gives the main window.</summary>
-    Function Angemeldet() As GARLETO_Zugang.Hauptfenster
+    Function Angemeldet() As GARLETO_Zugang.frmMain
         Dim f = Anmeldeformular()
         f.tbUserName.Text = TestBenutzer
         f.tbUserPw.Text = TestPasswort
         Assert.Empty(Meldungen(Sub() f.cmdVerbinden.PerformClick()))
-        Return My.MyProject.Forms.Hauptfenster
+        Return My.MyProject.Forms.frmMain
     End Function
 
     ''' <summary>

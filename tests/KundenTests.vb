@@ -3,7 +3,7 @@ Imports System.IO
 Public Class KundenTests
 
     ''' <summary>Opens "Benutzer neu" in the main window and fills the new customer's data.</summary>
-    Private Function NeuerKundeDialog(ByVal Haupt As GARLETO_Zugang.Hauptfenster) As a.BenutzerNeu
+    Private Function NeuerKundeDialog(ByVal Haupt As GARLETO_Zugang.frmMain) As a.BenutzerNeu
         Haupt.BenutzerNeuToolStripMenuItem.PerformClick()
         Dim d = My.MyProject.Forms.BenutzerNeu
         Dim Ende = DateTime.Now.AddSeconds(10)

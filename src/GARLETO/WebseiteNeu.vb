@@ -41,7 +41,7 @@ Public NotInheritable Class WebseiteNeu
 
     Private Sub LoadUserNames()
 
-        Dim sErrorText As String = My.Forms.Hauptfenster.sProgramName
+        Dim sErrorText As String = My.Forms.frmMain.sProgramName
         Dim sqlCon As New MySqlConnection
         mG.ReadConnectionSettings()
         sqlCon.ConnectionString = mG.sConnectionString
@@ -110,7 +110,7 @@ Public NotInheritable Class WebseiteNeu
 
     Private Function GetGuid(ByVal sUserName As String) As String
 
-        Dim sErrorText As String = My.Forms.Hauptfenster.sProgramName
+        Dim sErrorText As String = My.Forms.frmMain.sProgramName
         Dim sqlCon As New MySqlConnection
         mG.ReadConnectionSettings()
         sqlCon.ConnectionString = mG.sConnectionString
@@ -152,7 +152,7 @@ Public NotInheritable Class WebseiteNeu
 
     Private Sub LoadWebsiteNames()
 
-        Dim sErrorText As String = My.Forms.Hauptfenster.sProgramName
+        Dim sErrorText As String = My.Forms.frmMain.sProgramName
         Dim sqlCon As New MySqlConnection
         mG.ReadConnectionSettings()
         sqlCon.ConnectionString = mG.sConnectionString
@@ -210,7 +210,7 @@ Public NotInheritable Class WebseiteNeu
                         command.ExecuteNonQuery()
                     End Using
                 Catch ex As System.Exception
-                    MsgBox(My.Forms.Hauptfenster.sProgramName & " DB Fehler! " & ex.Message, MsgBoxStyle.Exclamation, Nothing)
+                    MsgBox(My.Forms.frmMain.sProgramName & " DB Fehler! " & ex.Message, MsgBoxStyle.Exclamation, Nothing)
                 End Try
             End If
 
@@ -220,7 +220,7 @@ Public NotInheritable Class WebseiteNeu
 
     Private Function CheckWebsite(ByVal sWebseite As String) As Boolean
 
-        Dim sErrorText As String = My.Forms.Hauptfenster.sProgramName
+        Dim sErrorText As String = My.Forms.frmMain.sProgramName
         Dim sqlCon As New MySqlConnection
         mG.ReadConnectionSettings()
         sqlCon.ConnectionString = mG.sConnectionString

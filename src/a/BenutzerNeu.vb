@@ -41,7 +41,7 @@ Public NotInheritable Class BenutzerNeu
             bRC = neuenISPConfUserAnlegen()
 
             If bRC = True Then
-                lvItem = My.Forms.Hauptfenster.lvKunde.Items.Add(tbNeuBenGuiId.Text)
+                lvItem = My.Forms.frmMain.lvKunde.Items.Add(tbNeuBenGuiId.Text)
                 lvItem.SubItems.Add(tBenutzer)
                 lvItem.SubItems.Add(tbNeuBenName.Text)
                 lvItem.SubItems.Add(tbNeuBenExterEmail.Text)

@@ -59,7 +59,7 @@ Public NotInheritable Class frmLogin
             If Angemeldet Then
                 My.Forms.SshFenster.Show()
                 GARLETO.mG.Anmelden(Benutzer)
-                My.Forms.Hauptfenster.Show()
+                My.Forms.frmMain.Show()
                 Me.Hide()
                 AnmeldungBeendet = True
             Else

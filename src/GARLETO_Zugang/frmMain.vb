@@ -1,5 +1,5 @@
 Namespace GARLETO_Zugang
-Partial Public NotInheritable Class Hauptfenster
+Partial Public NotInheritable Class frmMain
 
     Public webCount, mailDomainCount, mailAccountCount, dnsCount, mysqlCount, subDomainCount, ftpCount As Integer
     Public infoText1, infoText2, infoText3, infoText4, infoText5, infoText6, infoText7, infoText8 As String
@@ -9,7 +9,7 @@ Partial Public NotInheritable Class Hauptfenster
 
 
     ''' <summary>
-    ''' Shared, so one value serves every Hauptfenster instance and outlives any single form.
+    ''' Shared, so one value serves every frmMain instance and outlives any single form.
     ''' </summary>
     Public Shared statusText, onlineStatusText As String
     Public Shared stateFlag As Boolean = False
