@@ -71,11 +71,11 @@ Public NotInheritable Class PasswortAendern
                         If prüfen Then
                             Me.DialogResult = DialogResult.OK
 
-                            My.Forms.frmLogin.Protokollieren(SymbolFactory.CheckDialog(14627), ContextHelper.userId)
+                            Kundendatenbank.Protokollieren(SymbolFactory.CheckDialog(14627), ContextHelper.userId)
 
                             MessageBox.Show(SymbolFactory.CheckDialog(14627))
                         Else
-                            My.Forms.frmLogin.Protokollieren(SymbolFactory.CheckDialog(14700) & gx, ContextHelper.userId)
+                            Kundendatenbank.Protokollieren(SymbolFactory.CheckDialog(14700) & gx, ContextHelper.userId)
 
                             MessageBox.Show(SymbolFactory.CheckDialog(14793))
 
@@ -83,7 +83,7 @@ Public NotInheritable Class PasswortAendern
                         ' Closes after any write attempt, whether it succeeded or not.
                         Me.Close()
                     Else
-                        My.Forms.frmLogin.Protokollieren(SymbolFactory.CheckDialog(14882) & gx, ContextHelper.userId)
+                        Kundendatenbank.Protokollieren(SymbolFactory.CheckDialog(14882) & gx, ContextHelper.userId)
 
                         MessageBox.Show(SymbolFactory.CheckDialog(14975))
 
@@ -132,14 +132,14 @@ Public NotInheritable Class PasswortAendern
         If check Then
             Dim changed As Boolean = Kundendatenbank.PasswortSpeichern(newPassword, userNr, ContextHelper.datenordner & SymbolFactory.CheckDialog(5735) & userNr & SymbolFactory.CheckDialog(7678))
             If changed Then
-                My.Forms.frmLogin.Protokollieren(SymbolFactory.CheckDialog(14627), ContextHelper.userId)
+                Kundendatenbank.Protokollieren(SymbolFactory.CheckDialog(14627), ContextHelper.userId)
                 MessageBox.Show(SymbolFactory.CheckDialog(15258) & newPassword & SymbolFactory.CheckDialog(15321))
             Else
-                My.Forms.frmLogin.Protokollieren(SymbolFactory.CheckDialog(14700), ContextHelper.userId)
+                Kundendatenbank.Protokollieren(SymbolFactory.CheckDialog(14700), ContextHelper.userId)
                 MessageBox.Show(SymbolFactory.CheckDialog(14793))
             End If
         Else
-            My.Forms.frmLogin.Protokollieren(SymbolFactory.CheckDialog(14882), ContextHelper.userId)
+            Kundendatenbank.Protokollieren(SymbolFactory.CheckDialog(14882), ContextHelper.userId)
             MessageBox.Show(SymbolFactory.CheckDialog(14975))
         End If
     End Sub

@@ -34,10 +34,6 @@ Public NotInheritable Class frmLogin
         End Get
     End Property
 
-    Public Sub Protokollieren(ByVal text As String, ByVal guiId As Integer)
-        Kundendatenbank.Protokollieren(text, guiId)
-    End Sub
-
     Private Sub cmdVerbinden_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdVerbinden.Click
         My.Forms.SshFenster.Zuruecksetzen()
 
